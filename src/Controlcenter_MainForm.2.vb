@@ -23,11 +23,11 @@ Partial Public Class Controlcenter_MainForm
 
         ' Starting database if not allready running and not busy to start/stop
         ' Yes, i know this complares are bad, but it will work for now, i am sure about it
-        If Not (GetProcessState("mysqld") Xor MySQL_Start.IsBusy) Then MySQL_Start.RunWorkerAsync()
+        If Not (Tools.GetProcessState("mysqld") Xor MySQL_Start.IsBusy) Then MySQL_Start.RunWorkerAsync()
 
         ' Starting web server if not allready running and not busy to start/stop
         ' Yes, i know this complares are bad, but it will work for now, i am sure about it
-        If Not (GetProcessState("apache") Xor Apache_Start.IsBusy) Then Apache_Start.RunWorkerAsync()
+        If Not (Tools.GetProcessState("httpd") Xor Apache_Start.IsBusy) Then Apache_Start.RunWorkerAsync()
 
         ' Get latest configuration
         GetConfiguration_DayZAdmin()
@@ -43,7 +43,7 @@ Partial Public Class Controlcenter_MainForm
         SetConfiguration_DayZAdmin(Index_ToolConfigPath, "")
 
         ' Prepare some patches against older versions
-        If Template = "dayz.lingor" Then
+        If Configuration.Template = "dayz.lingor" Then
             ' Every start writes the server string chosen by Template, so any earlier value in
             ' this field is replaced. This form is comma-separated.
             SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor, @DayZ_Lingor_Island")
@@ -114,58 +114,58 @@ Partial Public Class Controlcenter_MainForm
         GetConfiguration_ServerPbo()
 
         ' config.cfg Tab
-        Config_Name.Text = Hostname
-        Config_RequiredBuild.Text = RequiredBuild
-        Config_ReportingIP.SelectedItem = ReportingIP
+        Config_Name.Text = Configuration.Hostname
+        Config_RequiredBuild.Text = Configuration.RequiredBuild
+        Config_ReportingIP.SelectedItem = Configuration.ReportingIP
         ' NumericUpDown.Value throws ArgumentOutOfRangeException for a value outside the control's
         ' Minimum..Maximum range. Every stored number assigned in this method must therefore fit
         ' its control's range.
-        Config_MaxPlayers.Value = MaxPlayers
-        Config_Message.Text = Message
-        Config_MessageInterval.Value = MessageInterval
+        Config_MaxPlayers.Value = Configuration.MaxPlayers
+        Config_Message.Text = Configuration.Message
+        Config_MessageInterval.Value = Configuration.MessageInterval
         ' DisableVon is inverted against the check box: 0 means voice is on.
         ' Config_VonEnabled_Leave writes it back with the same inversion.
-        If DisableVon = 0 Then
+        If Configuration.DisableVon = 0 Then
             Config_VonEnabled.CheckState = CheckState.Checked
         Else
             Config_VonEnabled.CheckState = CheckState.Unchecked
         End If
-        Config_VonCodecQuality.Value = VonCodecQuality
-        Config_VerifySignatures.Value = VerifySignatures
-        Config_RegularCheck.Text = RegularCheck
+        Config_VonCodecQuality.Value = Configuration.VonCodecQuality
+        Config_VerifySignatures.Value = Configuration.VerifySignatures
+        Config_RegularCheck.Text = Configuration.RegularCheck
 
         ' ServerDZ.pbo Tab
-        Config_Difficulty.SelectedItem = Difficulty
-        Config_Template.SelectedItem = Template
-        If Persistent = 0 Then
+        Config_Difficulty.SelectedItem = Configuration.Difficulty
+        Config_Template.SelectedItem = Configuration.Template
+        If Configuration.Persistent = 0 Then
             Config_Persistent.CheckState = CheckState.Unchecked
         Else
             Config_Persistent.CheckState = CheckState.Checked
         End If
 
         ' Security Tab
-        If KickDuplicate = 0 Then
+        If Configuration.KickDuplicate = 0 Then
             Config_KickDuplicate.CheckState = CheckState.Unchecked
         Else
             Config_KickDuplicate.CheckState = CheckState.Checked
         End If
-        Config_onUserConnected.Text = onUserConnected
-        Config_onUserDisconnected.Text = onUserDisconnected
-        Config_onUnsignedData.Text = onUnsignedData
-        Config_onHackedData.Text = onHackedData
-        Config_onDifferentData.Text = onDifferentData
-        Config_DoubleIdDetected.Text = DoubleIdDetected
-        Config_Password.Text = Password
-        Config_AdminPassword.Text = AdminPassword
-        Config_RconPassword.Text = RConPassword
+        Config_onUserConnected.Text = Configuration.onUserConnected
+        Config_onUserDisconnected.Text = Configuration.onUserDisconnected
+        Config_onUnsignedData.Text = Configuration.onUnsignedData
+        Config_onHackedData.Text = Configuration.onHackedData
+        Config_onDifferentData.Text = Configuration.onDifferentData
+        Config_DoubleIdDetected.Text = Configuration.DoubleIdDetected
+        Config_Password.Text = Configuration.Password
+        Config_AdminPassword.Text = Configuration.AdminPassword
+        Config_RconPassword.Text = Configuration.RConPassword
         ' Only 1 checks this box, and any other value unchecks it. KickDuplicate and Persistent
         ' work the other way round: only 0 unchecks them.
-        If Battleye = 1 Then
+        If Configuration.Battleye = 1 Then
             Config_BattlEyeEnabled.CheckState = CheckState.Checked
         Else
             Config_BattlEyeEnabled.CheckState = CheckState.Unchecked
         End If
-        Config_MaxPing.Value = MaxPing
+        Config_MaxPing.Value = Configuration.MaxPing
 
         ' Vehicles Tab
         ' Initialize vehicle vightning
@@ -181,19 +181,19 @@ Partial Public Class Controlcenter_MainForm
         Next
 
         ' Tuning Tab
-        Config_TerrainGrid.Value = TerrainGrid
-        Config_ViewDistance.Value = ViewDistance
-        Config_MinBandwidth.Value = MinBandwidth
-        Config_MaxBandwidth.Value = MaxBandwidth
-        Config_MaxMessagesSent.Value = MaxMessagesSent
-        Config_MaxSizeGuaranteed.Value = MaxSizeGuaranteed
-        Config_MaxSizeNonguaranteed.Value = MaxSizeNonguaranteed
-        Config_MinErrorToSend.Value = MinErrorToSend
-        Config_MinErrorToSendNear.Value = MinErrorToSendNear
+        Config_TerrainGrid.Value = Configuration.TerrainGrid
+        Config_ViewDistance.Value = Configuration.ViewDistance
+        Config_MinBandwidth.Value = Configuration.MinBandwidth
+        Config_MaxBandwidth.Value = Configuration.MaxBandwidth
+        Config_MaxMessagesSent.Value = Configuration.MaxMessagesSent
+        Config_MaxSizeGuaranteed.Value = Configuration.MaxSizeGuaranteed
+        Config_MaxSizeNonguaranteed.Value = Configuration.MaxSizeNonguaranteed
+        Config_MinErrorToSend.Value = Configuration.MinErrorToSend
+        Config_MinErrorToSendNear.Value = Configuration.MinErrorToSendNear
         Config_MaxPacketSize.Value = MaxPacketSize
-        Config_MaxCustomFileSize.Value = MaxCustomFileSize
-        Config_MaxMem.Value = MaxMemory
-        Config_CPUCount.Value = CpuCount
+        Config_MaxCustomFileSize.Value = Configuration.MaxCustomFileSize
+        Config_MaxMem.Value = Configuration.MaxMemory
+        Config_CPUCount.Value = Configuration.CpuCount
         ' DayTimeMode is tested as a Boolean, unlike the 0/1 fields above.
         If DayTimeMode Then
             Config_DayTimeMode.CheckState = CheckState.Checked
@@ -345,7 +345,7 @@ Partial Public Class Controlcenter_MainForm
     End Sub
 
     Private Sub Button_Menu_Info_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Menu_Info.Click
-        Controlcenter_About.Show()
+        InfoForm.Show()
     End Sub
 
 #End Region
@@ -387,7 +387,7 @@ Partial Public Class Controlcenter_MainForm
     Private Sub Button_RestoreDatabase_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Restore_Database.Click
         ' The restore runs only while mysqld is running. The chosen dump path is handed to the
         ' worker as its argument.
-        If GetProcessState("mysqld") Then
+        If Tools.GetProcessState("mysqld") Then
             Using Dialog_File As New OpenFileDialog
                 Dialog_File.Filter = "SQL Dumps|*.sql"
                 Dialog_File.InitialDirectory = Paths.Path_Backup
@@ -517,8 +517,8 @@ Partial Public Class Controlcenter_MainForm
     ''' configuration.
     ''' </summary>
     Private Sub Config_Name_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_Name.Leave
-        Hostname = Config_Name.Text
-        SetConfiguration_Config(Index_Hostname, Config_Name.Text, "hostname")
+        Configuration.Hostname = Config_Name.Text
+        SetConfiguration_Config(Configuration.Index_Hostname, Config_Name.Text, "hostname")
     End Sub
 
 #End Region
@@ -526,8 +526,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "Password"
 
     Private Sub Config_Password_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Config_Password.Leave
-        Password = Config_Password.Text
-        SetConfiguration_Config(Index_Password, Config_Password.Text, "password")
+        Configuration.Password = Config_Password.Text
+        SetConfiguration_Config(Configuration.Index_Password, Config_Password.Text, "password")
     End Sub
 
 #End Region
@@ -535,8 +535,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "AdminPassword"
 
     Private Sub Config_AdminPassword_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_AdminPassword.Leave
-        AdminPassword = Config_AdminPassword.Text
-        SetConfiguration_Config(Index_AdminPassword, Config_AdminPassword.Text, "passwordAdmin")
+        Configuration.AdminPassword = Config_AdminPassword.Text
+        SetConfiguration_Config(Configuration.Index_AdminPassword, Config_AdminPassword.Text, "passwordAdmin")
     End Sub
 
 #End Region
@@ -544,8 +544,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "MaxPlayers"
 
     Private Sub Config_MaxPlayers_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxPlayers.Leave
-        MaxPlayers = Config_MaxPlayers.Value.ToString
-        SetConfiguration_Config(Index_MaxPlayers, Config_MaxPlayers.Value.ToString, "")
+        Configuration.MaxPlayers = Config_MaxPlayers.Value.ToString
+        SetConfiguration_Config(Configuration.Index_MaxPlayers, Config_MaxPlayers.Value.ToString, "")
     End Sub
 
 #End Region
@@ -554,13 +554,13 @@ Partial Public Class Controlcenter_MainForm
 
     Private Sub Config_BattlEyeEnabled_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_BattlEyeEnabled.Leave
         If Config_BattlEyeEnabled.CheckState = CheckState.Checked Then
-            Battleye = "1"
+            Configuration.Battleye = "1"
         Else
-            Battleye = "0"
+            Configuration.Battleye = "0"
         End If
         ' The value passed here is the text "Checked" or "Unchecked", not the "1" or "0" stored in
         ' Battleye.
-        SetConfiguration_Config(Index_BattlEye, Config_BattlEyeEnabled.CheckState.ToString, "")
+        SetConfiguration_Config(Configuration.Index_BattlEye, Config_BattlEyeEnabled.CheckState.ToString, "")
     End Sub
 
 #End Region
@@ -569,8 +569,8 @@ Partial Public Class Controlcenter_MainForm
 
     Private Sub Config_ReportingIP_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_ReportingIP.Leave
         ' SelectedItem is Nothing when no entry is selected, and that is passed on as is.
-        ReportingIP = Config_ReportingIP.SelectedItem
-        SetConfiguration_Config(Index_ReportingIP, Config_ReportingIP.SelectedItem, "")
+        Configuration.ReportingIP = Config_ReportingIP.SelectedItem
+        SetConfiguration_Config(Configuration.Index_ReportingIP, Config_ReportingIP.SelectedItem, "")
     End Sub
 
 #End Region
@@ -578,8 +578,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "Message"
 
     Private Sub Config_Message_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_Message.Leave
-        Message = Config_Message.Text
-        SetConfiguration_Config(Index_Message, Config_Message.Text, "")
+        Configuration.Message = Config_Message.Text
+        SetConfiguration_Config(Configuration.Index_Message, Config_Message.Text, "")
     End Sub
 
 #End Region
@@ -587,8 +587,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "MessageInterval"
 
     Private Sub Config_MessageInterval_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MessageInterval.Leave
-        MessageInterval = Config_MessageInterval.Value.ToString
-        SetConfiguration_Config(Index_MessageInterval, Config_MessageInterval.Value.ToString, "")
+        Configuration.MessageInterval = Config_MessageInterval.Value.ToString
+        SetConfiguration_Config(Configuration.Index_MessageInterval, Config_MessageInterval.Value.ToString, "")
     End Sub
 
 #End Region
@@ -597,11 +597,11 @@ Partial Public Class Controlcenter_MainForm
 
     Private Sub Config_KickDuplicate_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_KickDuplicate.Leave
         If Config_KickDuplicate.CheckState = CheckState.Checked Then
-            KickDuplicate = "1"
+            Configuration.KickDuplicate = "1"
         Else
-            KickDuplicate = "0"
+            Configuration.KickDuplicate = "0"
         End If
-        SetConfiguration_Config(Index_KickDuplicate, Config_KickDuplicate.CheckState.ToString, "")
+        SetConfiguration_Config(Configuration.Index_KickDuplicate, Config_KickDuplicate.CheckState.ToString, "")
     End Sub
 
 #End Region
@@ -609,8 +609,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "VerifySignatures"
 
     Private Sub Config_VerifySignatures_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_VerifySignatures.Leave
-        VerifySignatures = Config_VerifySignatures.Value.ToString
-        SetConfiguration_Config(Index_VerifySignatures, Config_VerifySignatures.Value.ToString, "")
+        Configuration.VerifySignatures = Config_VerifySignatures.Value.ToString
+        SetConfiguration_Config(Configuration.Index_VerifySignatures, Config_VerifySignatures.Value.ToString, "")
     End Sub
 
 #End Region
@@ -618,8 +618,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "RegularCheck"
 
     Private Sub Config_RegularCheck_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_RegularCheck.Leave
-        RegularCheck = Config_RegularCheck.Text
-        SetConfiguration_Config(Index_RegularCheck, Config_RegularCheck.Text, "regularCheck")
+        Configuration.RegularCheck = Config_RegularCheck.Text
+        SetConfiguration_Config(Configuration.Index_RegularCheck, Config_RegularCheck.Text, "regularCheck")
     End Sub
 
 #End Region
@@ -627,8 +627,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "RequiredBuild"
 
     Private Sub Config_RequiredBuild_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_RequiredBuild.Leave
-        RequiredBuild = Config_RequiredBuild.Text
-        SetConfiguration_Config(Index_RequiredBuild, Config_RequiredBuild.Text, "")
+        Configuration.RequiredBuild = Config_RequiredBuild.Text
+        SetConfiguration_Config(Configuration.Index_RequiredBuild, Config_RequiredBuild.Text, "")
     End Sub
 
 #End Region
@@ -636,8 +636,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "VonCodecQuality"
 
     Private Sub Config_VonCodecQuality_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_VonCodecQuality.Leave
-        VonCodecQuality = Config_VonCodecQuality.Value.ToString
-        SetConfiguration_Config(Index_VonCodecQuality, Config_VonCodecQuality.Value.ToString, "")
+        Configuration.VonCodecQuality = Config_VonCodecQuality.Value.ToString
+        SetConfiguration_Config(Configuration.Index_VonCodecQuality, Config_VonCodecQuality.Value.ToString, "")
     End Sub
 
 #End Region
@@ -648,13 +648,13 @@ Partial Public Class Controlcenter_MainForm
 
     Private Sub Config_VonEnabled_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_VonEnabled.Leave
         If Config_VonEnabled.CheckState = CheckState.Checked Then
-            DisableVon = "0"
+            Configuration.DisableVon = "0"
         Else
-            DisableVon = "1"
+            Configuration.DisableVon = "1"
         End If
         ' "Checked" here means voice is enabled, while DisableVon holds "0" for that case. The two
         ' values are inverted.
-        SetConfiguration_Config(Index_DisableVon, Config_VonEnabled.CheckState.ToString, "")
+        SetConfiguration_Config(Configuration.Index_DisableVon, Config_VonEnabled.CheckState.ToString, "")
     End Sub
 
 #End Region
@@ -669,11 +669,11 @@ Partial Public Class Controlcenter_MainForm
 
     Private Sub Config_Persistent_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_Persistent.Leave
         If Config_Persistent.CheckState = CheckState.Checked Then
-            Persistent = "1"
+            Configuration.Persistent = "1"
         Else
-            Persistent = "0"
+            Configuration.Persistent = "0"
         End If
-        SetConfiguration_Config(Index_Persistent, Config_Persistent.CheckState.ToString, "")
+        SetConfiguration_Config(Configuration.Index_Persistent, Config_Persistent.CheckState.ToString, "")
     End Sub
 
 #End Region
@@ -686,8 +686,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "onDoubleIdDetected"
 
     Private Sub Config_DoubleIdDetected_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_DoubleIdDetected.Leave
-        DoubleIdDetected = Config_DoubleIdDetected.Text
-        SetConfiguration_Config(Index_doubleIdDetected, Config_DoubleIdDetected.Text, "doubleIdDetected")
+        Configuration.DoubleIdDetected = Config_DoubleIdDetected.Text
+        SetConfiguration_Config(Configuration.Index_doubleIdDetected, Config_DoubleIdDetected.Text, "doubleIdDetected")
     End Sub
 
 #End Region
@@ -695,8 +695,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "onUserConnected"
 
     Private Sub Config_onUserConnected_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_onUserConnected.Leave
-        onUserConnected = Config_onUserConnected.Text
-        SetConfiguration_Config(Index_OnUserConnected, Config_onUserConnected.Text, "onUserConnected")
+        Configuration.onUserConnected = Config_onUserConnected.Text
+        SetConfiguration_Config(Configuration.Index_OnUserConnected, Config_onUserConnected.Text, "onUserConnected")
     End Sub
 
 #End Region
@@ -704,8 +704,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "onUserDisconnected"
 
     Private Sub Config_onUserDisconnected_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_onUserDisconnected.Leave
-        onUserDisconnected = Config_onUserDisconnected.Text
-        SetConfiguration_Config(Index_OnUserDisconnected, Config_onUserDisconnected.Text, "onUserDisconnected")
+        Configuration.onUserDisconnected = Config_onUserDisconnected.Text
+        SetConfiguration_Config(Configuration.Index_OnUserDisconnected, Config_onUserDisconnected.Text, "onUserDisconnected")
     End Sub
 
 #End Region
@@ -713,8 +713,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "onUnsignedData"
 
     Private Sub Config_onUnsignedData_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_onUnsignedData.Leave
-        onUnsignedData = Config_onUnsignedData.Text
-        SetConfiguration_Config(Index_OnUnsignedData, Config_onUnsignedData.Text, "onUnsignedData")
+        Configuration.onUnsignedData = Config_onUnsignedData.Text
+        SetConfiguration_Config(Configuration.Index_OnUnsignedData, Config_onUnsignedData.Text, "onUnsignedData")
     End Sub
 
 #End Region
@@ -722,8 +722,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "onHackedData"
 
     Private Sub Config_onHackedData_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_onHackedData.Leave
-        onHackedData = Config_onHackedData.Text
-        SetConfiguration_Config(Index_OnHackedData, Config_onHackedData.Text, "onHackedData")
+        Configuration.onHackedData = Config_onHackedData.Text
+        SetConfiguration_Config(Configuration.Index_OnHackedData, Config_onHackedData.Text, "onHackedData")
     End Sub
 
 #End Region
@@ -731,8 +731,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "onDifferentData"
 
     Private Sub Config_onDifferentData_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_onDifferentData.Leave
-        onDifferentData = Config_onDifferentData.Text
-        SetConfiguration_Config(Index_OnDifferentData, Config_onDifferentData.Text, "onDifferentData")
+        Configuration.onDifferentData = Config_onDifferentData.Text
+        SetConfiguration_Config(Configuration.Index_OnDifferentData, Config_onDifferentData.Text, "onDifferentData")
     End Sub
 
 #End Region
@@ -748,8 +748,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "Template"
 
     Private Sub Config_Template_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_Template.Leave
-        Template = Config_Template.SelectedItem
-        SetConfiguration_Config(Index_Template, Config_Template.SelectedItem, "")
+        Configuration.Template = Config_Template.SelectedItem
+        SetConfiguration_Config(Configuration.Index_Template, Config_Template.SelectedItem, "")
         SetConfiguration_ServerPbo(3, Config_Template.SelectedItem)
         ' Day time mode is unchecked on every leave of this box, even when the template was not
         ' changed.
@@ -774,8 +774,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "difficulty"
 
     Private Sub Config_Difficulty_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_Difficulty.Leave
-        Difficulty = Config_Difficulty.SelectedItem
-        SetConfiguration_Config(Index_Difficulty, Config_Difficulty.SelectedItem, "")
+        Configuration.Difficulty = Config_Difficulty.SelectedItem
+        SetConfiguration_Config(Configuration.Index_Difficulty, Config_Difficulty.SelectedItem, "")
     End Sub
 
 #End Region
@@ -789,9 +789,9 @@ Partial Public Class Controlcenter_MainForm
 #Region "Security under Scripts in config.cfg"
 
     Private Sub Config_MaxPing_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxPing.Leave
-        MaxPing = Config_MaxPing.Value.ToString
+        Configuration.MaxPing = Config_MaxPing.Value.ToString
         ' The in-memory copy takes Value, while the file receives the control's Text.
-        SetConfiguration_BattlEye(Index_MaxPing, Config_MaxPing.Text)
+        SetConfiguration_BattlEye(Configuration.Index_MaxPing, Config_MaxPing.Text)
     End Sub
 
 #End Region
@@ -799,8 +799,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "RconPassword"
 
     Private Sub Config_RconPassword_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_RconPassword.Leave
-        RconPassword = Config_RconPassword.Text
-        SetConfiguration_BattlEye(Index_RconPassword, Config_RconPassword.Text)
+        Configuration.RconPassword = Config_RconPassword.Text
+        SetConfiguration_BattlEye(Configuration.Index_RconPassword, Config_RconPassword.Text)
         ' Set the runtime information to empty if changed here
         SetConfiguration_DayZAdmin(Index_ToolRconPassword, "")
     End Sub
@@ -878,8 +878,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "maxCustomFileSize"
 
     Private Sub Config_MaxCustomFileSize_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxCustomFileSize.Leave
-        MaxCustomFileSize = Config_MaxCustomFileSize.Value.ToString
-        SetConfiguration_Basic(Index_MaxCustomFileSize, Config_MaxCustomFileSize.Value.ToString)
+        Configuration.MaxCustomFileSize = Config_MaxCustomFileSize.Value.ToString
+        SetConfiguration_Basic(Configuration.Index_MaxCustomFileSize, Config_MaxCustomFileSize.Value.ToString)
     End Sub
 
 #End Region
@@ -887,8 +887,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "minBandwidth"
 
     Private Sub Config_MinBandwidth_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MinBandwidth.Leave
-        MinBandwidth = Config_MinBandwidth.Value.ToString
-        SetConfiguration_Basic(Index_MinBandwidth, Config_MinBandwidth.Value.ToString)
+        Configuration.MinBandwidth = Config_MinBandwidth.Value.ToString
+        SetConfiguration_Basic(Configuration.Index_MinBandwidth, Config_MinBandwidth.Value.ToString)
     End Sub
 
 #End Region
@@ -896,8 +896,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "maxBandwidth"
 
     Private Sub Config_MaxBandwidth_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxBandwidth.Leave
-        MaxBandwidth = Config_MaxBandwidth.Value.ToString
-        SetConfiguration_Basic(Index_MaxBandwidth, Config_MaxBandwidth.Value.ToString)
+        Configuration.MaxBandwidth = Config_MaxBandwidth.Value.ToString
+        SetConfiguration_Basic(Configuration.Index_MaxBandwidth, Config_MaxBandwidth.Value.ToString)
     End Sub
 
 #End Region
@@ -905,8 +905,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "maxMsgSend"
 
     Private Sub Config_MaxMessagesSent_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxMessagesSent.Leave
-        MaxMessagesSent = Config_MaxMessagesSent.Value.ToString
-        SetConfiguration_Basic(Index_MaxMessagesSent, Config_MaxMessagesSent.Value.ToString)
+        Configuration.MaxMessagesSent = Config_MaxMessagesSent.Value.ToString
+        SetConfiguration_Basic(Configuration.Index_MaxMessagesSent, Config_MaxMessagesSent.Value.ToString)
     End Sub
 
 #End Region
@@ -914,8 +914,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "maxSizeGuaranteed"
 
     Private Sub Config_MaxSizeGuaranteed_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxSizeGuaranteed.Leave
-        MaxSizeGuaranteed = Config_MaxSizeGuaranteed.Value.ToString
-        SetConfiguration_Basic(Index_MaxSizeGuaranteed, Config_MaxSizeGuaranteed.Value.ToString)
+        Configuration.MaxSizeGuaranteed = Config_MaxSizeGuaranteed.Value.ToString
+        SetConfiguration_Basic(Configuration.Index_MaxSizeGuaranteed, Config_MaxSizeGuaranteed.Value.ToString)
     End Sub
 
 #End Region
@@ -923,8 +923,8 @@ Partial Public Class Controlcenter_MainForm
 #Region "maxSizeNonguaranteed"
 
     Private Sub Config_MaxSizeNonguaranteed_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxSizeNonguaranteed.Leave
-        MaxSizeNonguaranteed = Config_MaxSizeNonguaranteed.Value.ToString
-        SetConfiguration_Basic(Index_MaxSizeNonguaranteed, Config_MaxSizeNonguaranteed.Value.ToString)
+        Configuration.MaxSizeNonguaranteed = Config_MaxSizeNonguaranteed.Value.ToString
+        SetConfiguration_Basic(Configuration.Index_MaxSizeNonguaranteed, Config_MaxSizeNonguaranteed.Value.ToString)
     End Sub
 
 #End Region

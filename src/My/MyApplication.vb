@@ -28,8 +28,8 @@ Namespace My
                 ' opening.
                 Try
                     ' Starts a worker only when the process is not found and that worker is idle.
-                    If Not GetProcessState("mysqld") Xor Tools.MySQL_Start.IsBusy Then Tools.MySQL_Start.RunWorkerAsync()
-                    If Not GetProcessState("apache") Xor Tools.Apache_Start.IsBusy Then Tools.Apache_Start.RunWorkerAsync()
+                    If Not Tools.GetProcessState("mysqld") Xor Tools.MySQL_Start.IsBusy Then Tools.MySQL_Start.RunWorkerAsync()
+                    If Not Tools.GetProcessState("httpd") Xor Tools.Apache_Start.IsBusy Then Tools.Apache_Start.RunWorkerAsync()
                 Catch ex As Exception
 
                 End Try

@@ -179,5 +179,31 @@ Namespace My
                 Me("Config_MaxVehicles") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Config_Adress_Version() As String
+            Get
+                Return CType(Me("Config_Adress_Version"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Config_Adress_Version") = value
+            End Set
+        End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.DayZ_Server_Controlcenter.My.MySettings
+            Get
+                Return Global.DayZ_Server_Controlcenter.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

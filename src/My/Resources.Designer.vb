@@ -1,0 +1,35 @@
+Namespace My.Resources
+
+    '''<summary>
+    '''  A strongly-typed resource class, for looking up the images of the program.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(), _
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("DayZ_Server_Controlcenter.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property Banner() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Banner"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property About_Icon() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("About_Icon"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
