@@ -77,5 +77,24 @@ Partial Public Class MainForm
 
     End Sub
 
+#Region "Information"
+    Private Sub btn_info_readme_Click(sender As System.Object, e As System.EventArgs) Handles btn_info_readme.Click
+        Process.Start("notepad", Paths.Path_Readme)
+    End Sub
+
+    Private Sub btn_info_log_Click(sender As System.Object, e As System.EventArgs) Handles btn_info_log.Click
+        ' The log writer buffers its entries, so they are flushed before the file is opened.
+        My.Application.Log.DefaultFileLogWriter.Flush()
+        Process.Start("notepad", My.Application.Log.DefaultFileLogWriter.FullLogFileName)
+    End Sub
+
+    Private Sub btn_info_view_Click(sender As System.Object, e As System.EventArgs) Handles btn_info_view.Click
+        InfoForm.Show()
+    End Sub
+
+    Private Sub btn_info_exit_Click(sender As System.Object, e As System.EventArgs) Handles btn_info_exit.Click
+        Me.Close()
+    End Sub
+#End Region
 
 End Class

@@ -14,14 +14,11 @@ Module Paths
         End Get
     End Property
 
-    Public Property Path_ArmA As String
-        Get
-            Return My.Settings.Path_ArmA
-        End Get
-        Set(ByVal value As String)
-            My.Settings.Path_ArmA = value
-        End Set
-    End Property
+    ''' <summary>
+    ''' Starts from the setting and is then read from Setup.xml, which My.Settings.Reload at start-up
+    ''' leaves alone.
+    ''' </summary>
+    Public Path_ArmA As String = My.Settings.Path_ArmA
 
     Public Property Path_Backup As String
         Get
