@@ -432,6 +432,64 @@ Partial Public Class Controlcenter_MainForm
 
 #End Region
 
+#Region "Logs"
+
+    ''' <summary>
+    ''' The length of the RPT log that is already shown, so each tick appends only what the log
+    ''' gained since.
+    ''' </summary>
+    Private Monitoring_LastFileSize As Long = 0
+
+    ''' <summary>
+    ''' The timer's state decides whether the link starts or stops the monitor, and the caption
+    ''' follows it.
+    ''' </summary>
+    Private Sub Button_StartMonitoring_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Button_StartMonitoring.LinkClicked
+        If MonitoringWorker.Enabled Then
+            MonitoringWorker.Stop()
+            Button_StartMonitoring.Text = "arma2oaserver.rpt (Start monitoring)"
+        Else
+            If File.Exists(Paths.Path_Logfile_Rpt) Then
+                MonitoringWorker.Start()
+                Button_StartMonitoring.Text = "arma2oaserver.rpt (Stop monitoring)"
+            Else
+                MsgBox("Unable to find the logfile!" & vbNewLine & vbNewLine & Paths.Path_Logfile_Rpt, MsgBoxStyle.Exclamation, "Warning!")
+            End If
+        End If
+    End Sub
+
+    Private Sub MonitoringWorker_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MonitoringWorker.Tick
+        If File.Exists(Paths.Path_Logfile_Rpt) Then
+            Try
+                ' The server keeps the log open for writing, so it is shared for reading and writing.
+                Using Log_Stream As FileStream = File.Open(Paths.Path_Logfile_Rpt, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+                    ' A log shorter than the part already shown was started anew, so it is read
+                    ' from its beginning.
+                    If Log_Stream.Length >= Monitoring_LastFileSize Then Log_Stream.Position = Monitoring_LastFileSize
+                    Using Log_Reader As New StreamReader(Log_Stream)
+                        LogText_RptLog.AppendText(Log_Reader.ReadToEnd())
+                        Monitoring_LastFileSize = Log_Stream.Position
+                    End Using
+                End Using
+            Catch exc As Exception
+                ' A failed read is tried again on the next tick
+            End Try
+        End If
+    End Sub
+
+    Private Sub Button_ReloadServerLog_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Button_ReloadServerLog.LinkClicked
+        If File.Exists(Paths.Path_Logfile_Server) Then
+            Try
+                ' The box is replaced with the whole log on each reload.
+                LogText_ServerLog.Text = File.ReadAllText(Paths.Path_Logfile_Server)
+            Catch exc As Exception
+                MsgBox("Unable to reload the server log!" & vbNewLine & vbNewLine & "Exception: " + exc.Message, MsgBoxStyle.Critical, "Errorcode: 0x0291")
+            End Try
+        End If
+    End Sub
+
+#End Region
+
 #Region "Configuration"
 
 #Region "Tools"
@@ -469,6 +527,22 @@ Partial Public Class Controlcenter_MainForm
         MySQL_Stop.RunWorkerAsync()
     End Sub
 
+    ''' <summary>
+    ''' Each service offers only Start or only Stop, as its process is running or not. The buttons
+    ''' are refreshed only while the administration panel is visible.
+    ''' </summary>
+    Private Sub BackgroundWorker_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackgroundWorker.Tick
+        If Panel_Administration.Visible Then
+            Dim Apache_Running As Boolean = Tools.GetProcessState("httpd")
+            Button_Apache_Start.Enabled = Not Apache_Running
+            Button_Apache_Stop.Enabled = Apache_Running
+
+            Dim MySQL_Running As Boolean = Tools.GetProcessState("mysqld")
+            Button_MySQL_Start.Enabled = Not MySQL_Running
+            Button_MySQL_Stop.Enabled = MySQL_Running
+        End If
+    End Sub
+
 #End Region
 
 #Region "Tuning - VehicleScript"
@@ -502,6 +576,16 @@ Partial Public Class Controlcenter_MainForm
                 BackupTimer.Stop()
                 Button_BackupTimer.Text = "Start"
         End Select
+    End Sub
+
+#End Region
+
+#Region "BackupTimer Tick"
+
+    Private Sub BackupTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackupTimer.Tick
+        ' A tick that comes while the previous backup still runs is skipped. False keeps the
+        ' worker's result dialogs away, so timed backups only write the log.
+        If Backup_Database.IsBusy = False Then Backup_Database.RunWorkerAsync(False)
     End Sub
 
 #End Region
@@ -863,6 +947,16 @@ Partial Public Class Controlcenter_MainForm
 
 #End Region
 
+#Region "MaxVehicles"
+
+    Private Sub Config_MaxVehicles_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxVehicles.Leave
+        ' No file is written here: ConfigWrite stores the value in Settings.xml when the window
+        ' closes.
+        Configuration.MaxVehicles = Config_MaxVehicles.Value.ToString
+    End Sub
+
+#End Region
+
 #End Region
 
 #End Region
@@ -928,6 +1022,115 @@ Partial Public Class Controlcenter_MainForm
     End Sub
 
 #End Region
+
+#Region "minErrorToSend"
+
+    Private Sub Config_MinErrorToSend_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MinErrorToSend.Leave
+        Configuration.MinErrorToSend = Config_MinErrorToSend.Value.ToString
+        SetConfiguration_Basic(Configuration.Index_MinErrorToSend, Config_MinErrorToSend.Value.ToString)
+    End Sub
+
+#End Region
+
+#Region "minErrorToSendNear"
+
+    Private Sub Config_MinErrorToSendNear_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MinErrorToSendNear.Leave
+        Configuration.MinErrorToSendNear = Config_MinErrorToSendNear.Value.ToString
+        SetConfiguration_Basic(Configuration.Index_MinErrorToSendNear, Config_MinErrorToSendNear.Value.ToString)
+    End Sub
+
+#End Region
+
+#Region "maxPacketSize"
+
+    Private Sub Config_MaxPacketSize_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxPacketSize.Leave
+        Configuration.MaxPacketSize = Config_MaxPacketSize.Value.ToString
+        SetConfiguration_Basic(Configuration.Index_MaxPacketSize, Config_MaxPacketSize.Value.ToString)
+    End Sub
+
+#End Region
+
+#End Region
+
+#End Region
+
+#Region "Server.ArmA2OAProfile"
+
+#Region "terrainGrid"
+
+    Private Sub Config_TerrainGrid_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_TerrainGrid.Leave
+        Configuration.TerrainGrid = Config_TerrainGrid.Value.ToString
+        SetConfiguration_Difficulty(Configuration.Index_TerrainGrid, Config_TerrainGrid.Value.ToString)
+    End Sub
+
+#End Region
+
+#Region "viewDistance"
+
+    Private Sub Config_ViewDistance_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_ViewDistance.Leave
+        Configuration.ViewDistance = Config_ViewDistance.Value.ToString
+        SetConfiguration_Difficulty(Configuration.Index_ViewDistance, Config_ViewDistance.Value.ToString)
+    End Sub
+
+#End Region
+
+#End Region
+
+#Region "config.php"
+
+#Region "cpuCount"
+
+    ''' <summary>
+    ''' CPU count and memory live in the admin tool's server string, which is rebuilt whole with
+    ''' the mod list of the current template, as Config_Template_Leave writes it.
+    ''' </summary>
+    Private Sub Config_CPUCount_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_CPUCount.Leave
+        Configuration.CpuCount = Config_CPUCount.Value.ToString
+        Select Case Configuration.Template
+            Case "dayz.lingor"
+                SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
+            Case "dayz.chernarus"
+                SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ")
+        End Select
+    End Sub
+
+#End Region
+
+#Region "maxMem"
+
+    Private Sub Config_MaxMem_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxMem.Leave
+        Configuration.MaxMemory = Config_MaxMem.Value.ToString
+        Select Case Configuration.Template
+            Case "dayz.lingor"
+                SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
+            Case "dayz.chernarus"
+                SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ")
+        End Select
+    End Sub
+
+#End Region
+
+#End Region
+
+#Region "dayz_server.pbo"
+
+#Region "DayTimeMode"
+
+    ''' <summary>
+    ''' Option 2 puts the map's day time package in place and option 1 its plain one. The active
+    ''' package is read first, because Config_Template_Leave swaps it without touching DayTimeMode,
+    ''' and the packages are only swapped when the box differs from it.
+    ''' </summary>
+    Private Sub Config_DayTimeMode_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_DayTimeMode.Leave
+        GetConfiguration_ServerPbo()
+        If Config_DayTimeMode.CheckState = CheckState.Checked And Not Configuration.DayTimeMode Then
+            Configuration.DayTimeMode = True
+            SetConfiguration_ServerPbo(2, Configuration.Template)
+        ElseIf Config_DayTimeMode.CheckState = CheckState.Unchecked And Configuration.DayTimeMode Then
+            Configuration.DayTimeMode = False
+            SetConfiguration_ServerPbo(1, Configuration.Template)
+        End If
+    End Sub
 
 #End Region
 

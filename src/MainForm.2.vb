@@ -328,6 +328,146 @@ Partial Public Class MainForm
     End Sub
 #End Region
 
+#Region "Configuration"
+    ''' <summary>
+    ''' Reads every server file again and fills the three pages from it. The saves edit the lines
+    ''' that these reads found, so this has to run before any of them.
+    ''' </summary>
+    Private Sub sub_conf_display()
+        Config.GetConfig_Config()
+        Config.GetConfig_Basic()
+        Config.GetConfig_Profile()
+        Config.GetConfig_BattlEye()
+        Config.GetConfig_Admin()
+        Config.GetConfig_Pbo()
+
+        'Basic
+        txt_conf_hostname.Text = Config.Hostname
+        ' The numbers are held as text and converted with the current culture, so the values of
+        ' basic.cfg, read with the local decimal separator, fit here.
+        num_conf_maxplayers.Value = Config.MaxPlayers
+        txt_conf_portserver.Text = Config.ServerPort
+        cbx_conf_reportingip.SelectedItem = Config.ReportingIP
+        txt_conf_message.Text = Config.Message
+        num_conf_messageinterval.Value = Config.MessageInterval
+        txt_conf_build.Text = Config.RequiredBuild
+        ' The box says voice is on, the file says it is disabled.
+        chk_conf_von.Checked = Not Config.DisableVon
+        num_conf_vonquality.Value = Config.VonCodecQuality
+        chk_conf_persistent.Checked = Config.Persistent
+        cbx_conf_difficulty.SelectedItem = Config.Difficulty
+        cbx_conf_template.SelectedItem = Config.Template
+        chk_conf_rmod.Checked = Config.rMod
+        chk_conf_day.Checked = Config.DayTime
+
+        'Security
+        txt_conf_passserver.Text = Config.Password
+        txt_conf_passadmin.Text = Config.AdminPassword
+        chk_conf_battleye.Checked = Config.Battleye
+        txt_conf_passrcon.Text = Config.RConPassword
+        num_conf_maxping.Value = Config.MaxPing
+        num_conf_verifysign.Value = Config.VerifySignatures
+        chk_conf_kickduplicate.Checked = Config.KickDuplicate
+        txt_conf_onuserconnected.Text = Config.onUserConnected
+        txt_conf_onuserdisconnected.Text = Config.onUserDisconnected
+        txt_conf_onunsigneddata.Text = Config.onUnsignedData
+        txt_conf_onhackeddata.Text = Config.onHackedData
+        txt_conf_ondifferentdata.Text = Config.onDifferentData
+        txt_conf_doubleid.Text = Config.DoubleIdDetected
+        txt_conf_regularcheck.Text = Config.RegularCheck
+
+        'Tuning
+        num_conf_viewdist.Value = Config.ViewDistance
+        num_conf_terraingrid.Value = Config.TerrainGrid
+        num_conf_minband.Value = Config.MinBandwidth
+        num_conf_maxband.Value = Config.MaxBandwidth
+        num_conf_maxmessagessent.Value = Config.MaxMessagesSent
+        num_conf_maxsizeguaranteed.Value = Config.MaxSizeGuaranteed
+        num_conf_maxsizenonguaranteed.Value = Config.MaxSizeNonguaranteed
+        num_conf_minerrortosend.Value = Config.MinErrorToSend
+        num_conf_minerrortosendnear.Value = Config.MinErrorToSendNear
+        num_conf_maxcustomsize.Value = Config.MaxCustomFileSize
+        num_conf_maxvehicles.Value = My.Settings.Config_MaxVehicles
+    End Sub
+
+    ''' <summary>
+    ''' Template holds the "dayz" form between saves, as GetConfig_Config leaves it, because
+    ''' SetConfig_Admin and SetConfig_Pbo compare it with "dayz.lingor". Only for SetConfig_Config
+    ''' does it take the "rmod" form while rMod is on.
+    ''' </summary>
+    Private Sub btn_conf1_save_Click(sender As System.Object, e As System.EventArgs) Handles btn_conf1_save.Click
+        ' Another map than the one in the file means the pbo is switched to that map.
+        Dim ChangeTemplate As Boolean = Not cbx_conf_template.SelectedItem = Config.Template
+
+        Config.Hostname = txt_conf_hostname.Text
+        Config.MaxPlayers = num_conf_maxplayers.Value.ToString
+        Config.ServerPort = txt_conf_portserver.Text
+        Config.ReportingIP = cbx_conf_reportingip.SelectedItem
+        Config.Message = txt_conf_message.Text
+        Config.MessageInterval = num_conf_messageinterval.Value.ToString
+        Config.RequiredBuild = txt_conf_build.Text
+        Config.DisableVon = Not chk_conf_von.Checked
+        Config.VonCodecQuality = num_conf_vonquality.Value.ToString
+        Config.Persistent = chk_conf_persistent.Checked
+        Config.Difficulty = cbx_conf_difficulty.SelectedItem
+        Config.Template = cbx_conf_template.SelectedItem
+        Config.rMod = chk_conf_rmod.Checked
+        Config.DayTime = chk_conf_day.Checked
+
+        If Config.rMod Then Config.Template = Config.Template.Replace("dayz", "rmod")
+        Config.SetConfig_Config()
+        Config.Template = Config.Template.Replace("rmod", "dayz")
+        Config.SetConfig_Admin(Config.Template.Replace("rmod", "dayz"), Config.rMod)
+        Config.SetConfig_Pbo(ChangeTemplate)
+
+        ' A new map starts from its variant without day time.
+        If ChangeTemplate Then chk_conf_day.Checked = False
+    End Sub
+
+    Private Sub btn_conf2_save_Click(sender As System.Object, e As System.EventArgs) Handles btn_conf2_save.Click
+        Config.Password = txt_conf_passserver.Text
+        Config.AdminPassword = txt_conf_passadmin.Text
+        Config.Battleye = chk_conf_battleye.Checked
+        Config.RConPassword = txt_conf_passrcon.Text
+        Config.MaxPing = num_conf_maxping.Value.ToString
+        Config.VerifySignatures = num_conf_verifysign.Value.ToString
+        Config.KickDuplicate = chk_conf_kickduplicate.Checked
+        Config.onUserConnected = txt_conf_onuserconnected.Text
+        Config.onUserDisconnected = txt_conf_onuserdisconnected.Text
+        Config.onUnsignedData = txt_conf_onunsigneddata.Text
+        Config.onHackedData = txt_conf_onhackeddata.Text
+        Config.onDifferentData = txt_conf_ondifferentdata.Text
+        Config.DoubleIdDetected = txt_conf_doubleid.Text
+        Config.RegularCheck = txt_conf_regularcheck.Text
+
+        ' SetConfig_Config writes the template back too, so it gets the "rmod" form here as well.
+        If Config.rMod Then Config.Template = Config.Template.Replace("dayz", "rmod")
+        Config.SetConfig_Config()
+        Config.Template = Config.Template.Replace("rmod", "dayz")
+        Config.SetConfig_BattlEye()
+        ' The admin tool holds the RCon password too.
+        Config.SetConfig_Admin(Config.Template.Replace("rmod", "dayz"), Config.rMod)
+    End Sub
+
+    Private Sub btn_conf3_save_Click(sender As System.Object, e As System.EventArgs) Handles btn_conf3_save.Click
+        Config.ViewDistance = num_conf_viewdist.Value.ToString
+        Config.TerrainGrid = num_conf_terraingrid.Value.ToString
+        Config.MinBandwidth = num_conf_minband.Value.ToString
+        Config.MaxBandwidth = num_conf_maxband.Value.ToString
+        Config.MaxMessagesSent = num_conf_maxmessagessent.Value.ToString
+        Config.MaxSizeGuaranteed = num_conf_maxsizeguaranteed.Value.ToString
+        Config.MaxSizeNonguaranteed = num_conf_maxsizenonguaranteed.Value.ToString
+        Config.MinErrorToSend = num_conf_minerrortosend.Value.ToString
+        Config.MinErrorToSendNear = num_conf_minerrortosendnear.Value.ToString
+        Config.MaxCustomFileSize = num_conf_maxcustomsize.Value.ToString
+        ' Stored for the vehicle generator, which passes it as --limit.
+        My.Settings.Config_MaxVehicles = num_conf_maxvehicles.Value.ToString
+
+        Config.SetConfig_Profile()
+        Config.SetConfig_Basic()
+    End Sub
+#End Region
+
 #Region "Administration"
 
 #Region "Administration - Database Backup/Restore"

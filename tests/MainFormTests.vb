@@ -1,0 +1,59 @@
+Imports DayZ_Server_Controlcenter
+
+<Collection("Program")>
+Public Class MainFormTests
+
+    Private Const Key_Version As String = "HKEY_CURRENT_USER\Software\DayZ Server Controlcenter\Version"
+    Private ReadOnly Version As String = Program.MyProject.Application.Info.Version.ToString
+
+    Sub New()
+        World.ResetServerFiles()
+        Paths.Path_ArmA = World.Tree & "/ArmA"
+        Tools.RegWrite(Key_Version, Version)
+    End Sub
+
+    <Fact>
+    Public Sub Start_without_XAMPP_asks_for_the_setup_and_closes()
+        Paths.Path_ArmA = World.Tree & "/NotInstalled"
+        Using boxes As New MessageBoxes, form As New MainForm
+            form.Show()
+            Assert.Equal("Error!: Please install the server with the Set Up Wizard before using the Controlcenter!", boxes.WaitFor(1))
+            Assert.True(World.WaitFor(Function() form.IsDisposed))
+            Assert.False(form.timer_worker.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Start_with_another_installed_version_asks_to_update()
+        Tools.RegWrite(Key_Version, "0.9.0.0")
+        Using boxes As New MessageBoxes With {.Answer = DialogResult.No}, form As New MainForm
+            form.Show()
+            Assert.StartsWith("Warning!: It is highly recommended to update", boxes.WaitFor(1))
+            Assert.True(World.WaitFor(Function() form.IsDisposed))
+        End Using
+        Using boxes As New MessageBoxes With {.Answer = DialogResult.Yes}, form As New MainForm
+            form.Show()
+            boxes.WaitFor(1)
+            Assert.True(World.WaitFor(Function() form.timer_worker.Enabled))
+            form.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Start_with_the_same_version_shows_the_information_panel()
+        Using boxes As New MessageBoxes, form As New MainForm
+            form.Show()
+            Assert.True(World.WaitFor(Function() form.timer_worker.Enabled))
+            Assert.Empty(boxes.Shown)
+            Assert.Equal("DayZ Server Controlcenter - Information", form.Text)
+            Assert.True(form.main_pnl_info.Visible)
+            Assert.Equal(File.ReadAllText(Paths.Path_Logfile_Server), form.txt_adm_log.Text)
+            Assert.Equal("1.62.0.96584", form.txt_info_beta_installed.Text)
+            Assert.Equal("Not available", form.lbl_version_online.Text)
+            Assert.True(form.timer_monitor.Enabled)
+            form.Close()
+            Assert.False(form.timer_worker.Enabled)
+        End Using
+    End Sub
+
+End Class
