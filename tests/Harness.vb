@@ -26,6 +26,13 @@ Public Class World
     Sub New()
         Run("bash", """" & Repo & "/stubs/make-tree.sh"" """ & Tree & """")
         Environment.SetEnvironmentVariable("PATH", Repo & "/stubs/bin:" & Environment.GetEnvironmentVariable("PATH"))
+        Configure()
+    End Sub
+
+    ''' <summary>
+    ''' Points the program's settings at the tree.
+    ''' </summary>
+    Public Shared Sub Configure()
         Program.Settings.Path_Controlcenter = Tree & "/Controlcenter"
         Program.Settings.Path_Backup = Tree & "/Backup"
         Paths.Path_ArmA = Tree & "/ArmA"
@@ -67,6 +74,14 @@ Public Class World
             Threading.Thread.Sleep(50)
         Loop
         Return True
+    End Function
+
+    ''' <summary>
+    ''' Whether a process of that name runs. Unlike Tools.GetProcessState it does not read the
+    ''' name of a process that may exit meanwhile, which throws under Mono.
+    ''' </summary>
+    Public Shared Function Running(ByVal name As String) As Boolean
+        Return Process.GetProcessesByName(name).Length > 0
     End Function
 
     ''' <summary>

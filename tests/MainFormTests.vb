@@ -56,4 +56,53 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Trackbar_shows_one_panel_a_position_and_stops_at_2_while_the_server_runs()
+        Using boxes As New MessageBoxes, form As New MainForm
+            form.Show()
+            Dim panels = {form.main_pnl_info, form.main_pnl_adm, form.main_pnl_data, form.main_pnl_conf}
+            Dim titles = {"Information", "Administration", "Database", "Configuration"}
+            For position As Integer = 3 To 0 Step -1
+                form.tb_main.Value = position
+                Assert.Equal({panels(position)}, panels.Where(Function(p) p.Visible))
+                Assert.Equal("DayZ Server Controlcenter - " & titles(position), form.Text)
+            Next
+            Using server As Process = Process.Start(World.Tree & "/ArmA/arma2oaserver", "60")
+                World.Raise(form, "timer_worker_Tick")
+                Assert.Equal(2, form.tb_main.Maximum)
+                Assert.True(form.btn_adm_catch.Enabled)
+                server.Kill()
+                server.WaitForExit()
+            End Using
+            World.Raise(form, "timer_worker_Tick")
+            Assert.Equal(3, form.tb_main.Maximum)
+            Assert.Empty(boxes.Shown)
+            form.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Information_buttons_open_readme_log_and_info_window_and_exit()
+        Dim notepad As String = World.Tree & "/notepad.log"
+        File.Delete(notepad)
+        Environment.SetEnvironmentVariable("NOTEPAD_LOG", notepad)
+        Using boxes As New MessageBoxes, form As New MainForm
+            form.Show()
+            form.btn_info_readme.PerformClick()
+            Assert.True(World.WaitFor(Function() File.Exists(notepad)))
+            Assert.Equal({Paths.Path_Readme.Replace("\", "/")}, File.ReadAllLines(notepad))
+            File.Delete(notepad)
+            Dim entry As String = "Entry " & Guid.NewGuid.ToString
+            Program.MyProject.Application.Log.WriteEntry(entry)
+            form.btn_info_log.PerformClick()
+            Assert.True(World.WaitFor(Function() File.Exists(notepad)))
+            Assert.Contains(entry, File.ReadAllText(File.ReadAllLines(notepad)(0)))
+            form.btn_info_view.PerformClick()
+            Dim info As InfoForm = Application.OpenForms.OfType(Of InfoForm).Single
+            info.Close()
+            form.btn_info_exit.PerformClick()
+            Assert.True(World.WaitFor(Function() form.IsDisposed))
+        End Using
+    End Sub
+
 End Class

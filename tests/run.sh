@@ -8,7 +8,8 @@ bash stubs/user32/build.sh tests/bin/Debug/net48
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 results=$(mktemp -d)
 set +e
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+# A home of its own: the program's settings, log and Mono's registry start empty each run.
+HOME=$results MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
     tests/bin/Debug/net48/DayZServerControlcenter.Tests.dll -parallel none -noappdomain -xml "$results/results.xml" "$@"
 set -e
 python3 - "$results/results.xml" <<'PY'
