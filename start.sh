@@ -11,7 +11,7 @@ tree=${DAYZ_TREE:-/tmp/dayz-controlcenter}
 dotnet build "$repo/src" -nologo -v q -nodeReuse:false -p:UseSharedCompilation=false
 bash "$repo/stubs/make-tree.sh" "$tree"
 
-export PATH=$repo/stubs/bin:$PATH
+export PATH=$repo/stubs/notepad:$PATH
 export MONO_IOMAP=all
 cd "$tree/Controlcenter"
 if [ -n "${DISPLAY:-}" ]; then

@@ -7,9 +7,10 @@
 #                       stands in for the game server's process
 #   DIR/ArmA/@DayZ_Blizzard              the server folder: addons (pbo and its .bak variants),
 #                       config (config.cfg, basic.cfg, profile, BattlEye, RPT and server logs)
-#   DIR/ArmA/@DayZ_Blizzard/xampp        the bundled XAMPP: the .exe wrappers (stubs/xampp-exe.sh),
-#                       MySQL's my.ini and data folder with the databases (stubs/database.sql),
-#                       Apache's httpd.conf, htdocs (dayz/config.php), install/vehicles.pl
+#   DIR/ArmA/@DayZ_Blizzard/xampp        the bundled XAMPP: the .exe wrappers (stubs/xampp/exe.sh),
+#                       mysql/bin/my.ini and the data folder mysql/data with the databases
+#                       (stubs/xampp/database.sql), apache/conf/httpd.conf, htdocs (dayz/config.php),
+#                       install/vehicles.pl
 # and puts the values that the set-up wizard and Windows hold into Mono's registry under $HOME:
 # the installed version (the build's assembly version), the installed beta build and the decimal
 # separator. The game's folder is laid out only when DIR/ArmA does not exist yet; the program's
@@ -48,17 +49,18 @@ if [ ! -d "$arma" ]; then
     cp -a "$stubs/tree/ArmA" "$dir/"
     link /bin/sleep "$arma/arma2oaserver"
     sed -i "s|{ARMA}|$arma|g" "$xampp/htdocs/dayz/config.php"
-    sed -i "s|{XAMPP}|$xampp|g" "$xampp/mysql/bin/my.ini" "$xampp/apache/conf/httpd.conf"
-    mkdir -p "$xampp/apache/bin" "$xampp/apache/logs" "$xampp/perl/bin" "$xampp/mysql/data"
+    mkdir -p "$xampp/mysql/bin" "$xampp/mysql/data" "$xampp/apache/bin" "$xampp/apache/conf" "$xampp/apache/logs" "$xampp/perl/bin"
+    sed "s|{XAMPP}|$xampp|g" "$stubs/xampp/my.ini" >"$xampp/mysql/bin/my.ini"
+    sed "s|{XAMPP}|$xampp|g" "$stubs/xampp/httpd.conf" >"$xampp/apache/conf/httpd.conf"
     for exe in mysql/bin/mysqld mysql/bin/mysqladmin mysql/bin/mysqldump mysql/bin/mysql apache/bin/httpd perl/bin/perl; do
-        cp "$stubs/xampp-exe.sh" "$xampp/$exe.exe"
+        cp "$stubs/xampp/exe.sh" "$xampp/$exe.exe"
         chmod +x "$xampp/$exe.exe"
     done
     link /usr/sbin/mariadbd "$xampp/mysql/bin/mysqld"
     link /usr/sbin/apache2 "$xampp/apache/bin/httpd"
     # Runs the server once without networking (bootstrap) to create its tables, then the databases.
     if ! mariadb-install-db --defaults-file="$xampp/mysql/bin/my.ini" --auth-root-authentication-method=normal \
-        --skip-test-db --extra-file="$stubs/database.sql" >"$xampp/mysql/install.log" 2>&1; then
+        --skip-test-db --extra-file="$stubs/xampp/database.sql" >"$xampp/mysql/install.log" 2>&1; then
         cat "$xampp/mysql/install.log" "$xampp/mysql/data/mysql_error.log" >&2 || true
         exit 1
     fi

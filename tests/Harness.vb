@@ -25,7 +25,7 @@ Public Class World
 
     Sub New()
         Run("bash", """" & Repo & "/stubs/make-tree.sh"" """ & Tree & """")
-        Environment.SetEnvironmentVariable("PATH", Repo & "/stubs/bin:" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("PATH", Repo & "/stubs/notepad:" & Environment.GetEnvironmentVariable("PATH"))
         Configure()
     End Sub
 

@@ -3,6 +3,19 @@ Imports System.IO
 Namespace My
     Partial Class MyApplication
 
+        ''' <summary>
+        ''' My.Application is one object a thread, and so would be its log. A worker's log could
+        ''' not open the file that the first one holds under Mono, so all threads write through
+        ''' one log, as they share its file on Windows.
+        ''' </summary>
+        Private Shared ReadOnly SharedLog As New Logging.Log
+
+        Public Shadows ReadOnly Property Log As Logging.Log
+            Get
+                Return SharedLog
+            End Get
+        End Property
+
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
 
 #Region "Logger"
