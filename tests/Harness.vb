@@ -39,10 +39,13 @@ Public Class World
     End Sub
 
     ''' <summary>
-    ''' Stops what the program started from the tree (the servers, the game server).
+    ''' Stops what the program started from the tree (the servers, the game server), then removes
+    ''' the tree.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Run("pkill", "-f """ & Tree & """")
+        WaitFor(Function() Run("pgrep", "-f """ & Tree & """") <> 0)
+        Run("rm", "-rf """ & Tree & """")
     End Sub
 
     ''' <summary>
