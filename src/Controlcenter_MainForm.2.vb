@@ -111,7 +111,7 @@ Partial Public Class Controlcenter_MainForm
         GetConfiguration_Difficulty()
         GetConfiguration_VehicleScript()
         GetConfiguration_DayZAdmin()
-        GetConfiguration_ServerPbo()
+        'GetConfiguration_ServerPbo()
 
         ' config.cfg Tab
         Config_Name.Text = Configuration.Hostname
@@ -1082,16 +1082,16 @@ Partial Public Class Controlcenter_MainForm
 
     ''' <summary>
     ''' CPU count and memory live in the admin tool's server string, which is rebuilt whole with
-    ''' the mod list of the current template, as Config_Template_Leave writes it.
+    ''' the mod list of the current template in the form Config_Template_Leave writes. As in
+    ''' Controlcenter_Start, every template but "dayz.lingor" takes the Chernarus list.
     ''' </summary>
     Private Sub Config_CPUCount_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_CPUCount.Leave
         Configuration.CpuCount = Config_CPUCount.Value.ToString
-        Select Case Configuration.Template
-            Case "dayz.lingor"
-                SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
-            Case "dayz.chernarus"
-                SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ")
-        End Select
+        If Configuration.Template = "dayz.lingor" Then
+            SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
+        Else
+            SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ")
+        End If
     End Sub
 
 #End Region
@@ -1100,12 +1100,11 @@ Partial Public Class Controlcenter_MainForm
 
     Private Sub Config_MaxMem_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxMem.Leave
         Configuration.MaxMemory = Config_MaxMem.Value.ToString
-        Select Case Configuration.Template
-            Case "dayz.lingor"
-                SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
-            Case "dayz.chernarus"
-                SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ")
-        End Select
+        If Configuration.Template = "dayz.lingor" Then
+            SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
+        Else
+            SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ")
+        End If
     End Sub
 
 #End Region
@@ -1122,7 +1121,7 @@ Partial Public Class Controlcenter_MainForm
     ''' and the packages are only swapped when the box differs from it.
     ''' </summary>
     Private Sub Config_DayTimeMode_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_DayTimeMode.Leave
-        GetConfiguration_ServerPbo()
+        'GetConfiguration_ServerPbo()
         If Config_DayTimeMode.CheckState = CheckState.Checked And Not Configuration.DayTimeMode Then
             Configuration.DayTimeMode = True
             SetConfiguration_ServerPbo(2, Configuration.Template)

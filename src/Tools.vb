@@ -449,7 +449,12 @@ L0: Return False
     ''' </summary>
     Public Function GetProcessState(ByVal name As String) As Boolean
         For Each p As Process In Process.GetProcesses
-            If p.ProcessName.StartsWith(name) Then Return True
+            ' Under Mono the name of a process that has ended since the list was taken cannot be
+            ' read; such a process is passed over, as Windows leaves it out of the list.
+            Try
+                If p.ProcessName.StartsWith(name) Then Return True
+            Catch ex As InvalidOperationException
+            End Try
         Next
         Return False
     End Function

@@ -10,6 +10,11 @@ Namespace My
         ''' </summary>
         Private Shared ReadOnly SharedLog As New Logging.Log
 
+        Shared Sub New()
+            ' The log's file is closed when the program ends, so that its last entries are written.
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() SharedLog.DefaultFileLogWriter.Close()
+        End Sub
+
         Public Shadows ReadOnly Property Log As Logging.Log
             Get
                 Return SharedLog
