@@ -111,7 +111,7 @@ Partial Public Class Controlcenter_MainForm
         GetConfiguration_Difficulty()
         GetConfiguration_VehicleScript()
         GetConfiguration_DayZAdmin()
-        'GetConfiguration_ServerPbo()
+        GetConfiguration_ServerPbo()
 
         ' config.cfg Tab
         Config_Name.Text = Configuration.Hostname

@@ -51,6 +51,8 @@ Public Class MainFormTests
             Assert.Equal("1.62.0.96584", form.txt_info_beta_installed.Text)
             Assert.Equal("Not available", form.lbl_version_online.Text)
             Assert.True(form.timer_monitor.Enabled)
+            Assert.Equal(New Uri(Program.Settings.Config_Adress_Admin), form.browser_dayz.Url)
+            Assert.Equal(New Uri(Program.Settings.Config_Adress_Chive), form.browser_chive.Url)
             form.Close()
             Assert.False(form.timer_worker.Enabled)
         End Using
@@ -76,6 +78,7 @@ Public Class MainFormTests
             End Using
             World.Raise(form, "timer_worker_Tick")
             Assert.Equal(3, form.tb_main.Maximum)
+            Assert.Equal("Not running ...", form.txt_info_cpu_server.Text)
             Assert.Empty(boxes.Shown)
             form.Close()
         End Using
