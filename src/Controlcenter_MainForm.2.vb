@@ -1121,7 +1121,7 @@ Partial Public Class Controlcenter_MainForm
     ''' and the packages are only swapped when the box differs from it.
     ''' </summary>
     Private Sub Config_DayTimeMode_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_DayTimeMode.Leave
-        'GetConfiguration_ServerPbo()
+        GetConfiguration_ServerPbo()
         If Config_DayTimeMode.CheckState = CheckState.Checked And Not Configuration.DayTimeMode Then
             Configuration.DayTimeMode = True
             SetConfiguration_ServerPbo(2, Configuration.Template)
