@@ -59,6 +59,31 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub Start_reports_another_online_version()
+        Dim online As String = World.Tree & "/version.txt"
+        File.WriteAllText(online, "9.9.9.9" & vbLf)
+        Program.Settings.Config_Adress_Version = New Uri(online).ToString
+        Try
+            Using boxes As New MessageBoxes, form As New MainForm
+                form.Show()
+                Assert.StartsWith("New build available!: Your local Controlcenter version does not match", boxes.WaitFor(1))
+                Assert.Equal("9.9.9.9", form.lbl_version_online.Text)
+                form.Close()
+            End Using
+            File.WriteAllText(online & ".same", Version)
+            Program.Settings.Config_Adress_Version = New Uri(online & ".same").ToString
+            Using boxes As New MessageBoxes, form As New MainForm
+                form.Show()
+                Assert.True(World.WaitFor(Function() form.timer_worker.Enabled))
+                Assert.Empty(boxes.Shown)
+                form.Close()
+            End Using
+        Finally
+            Program.Settings.Config_Adress_Version = ""
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Trackbar_shows_one_panel_a_position_and_stops_at_2_while_the_server_runs()
         Using boxes As New MessageBoxes, form As New MainForm
             form.Show()
