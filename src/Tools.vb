@@ -220,7 +220,7 @@ Module Tools
             Database_Backup_Process.WaitForExit()
             ' e.Argument controls the result dialogs. Only False suppresses them, leaving just the
             ' log entries.
-            If Not e.Argument = False Then
+            If Not False.Equals(e.Argument) Then
                 Select Case Database_Backup_Process.ExitCode
                     Case 0
                         My.Application.Log.WriteEntry("Dumped to '" & My.Settings.Path_Backup & "'.", TraceEventType.Information)
@@ -240,7 +240,7 @@ Module Tools
         Catch ex As Exception
             My.Application.Log.WriteEntry(My.Computer.Clock.LocalTime & " An exception occured!", TraceEventType.Critical)
             My.Application.Log.WriteException(ex)
-            If Not e.Argument = False Then
+            If Not False.Equals(e.Argument) Then
                 MessageBox.Show("Error while dumping the database: Exception!" & vbNewLine & vbNewLine & "Exception: " & ex.Message, "Errorcode: 0x1025", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         End Try

@@ -59,7 +59,7 @@ Public Class AdminTests
     ''' Whether a server of the tree ("mysql/bin/mysqld", "apache/bin/httpd") runs.
     ''' </summary>
     Private Shared Function Runs(ByVal server As String) As Boolean
-        Return World.Run("pgrep", "-f """ & XAMPP & "/" & server & """") = 0
+        Return World.Run("pkill", "-0 -f """ & XAMPP & "/" & server & """") = 0
     End Function
 
     ''' <summary>
@@ -90,10 +90,28 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>
-    ''' Apache start, Apache stop, MySQL start, MySQL stop: whether each button is enabled.
+    ''' Clicks a button that starts a worker, waits until the worker is done and returns what the
+    ''' message boxes said so far. A worker shows its box on its own thread, which disables the
+    ''' window, and Mono's drawing is not thread-safe: the window is hidden meanwhile, so that only
+    ''' the box is drawn.
     ''' </summary>
-    Private Function Buttons() As Boolean()
-        Return {Window.btn_adm_apache_start.Enabled, Window.btn_adm_apache_stop.Enabled, Window.btn_adm_mysql_start.Enabled, Window.btn_adm_mysql_stop.Enabled}
+    Private Function Press(ByVal button As Button, ByVal worker As ComponentModel.BackgroundWorker) As String
+        button.PerformClick()
+        Window.Hide()
+        Assert.True(World.WaitFor(Function() Not worker.IsBusy, 60))
+        Window.Show()
+        Return Boxes.WaitFor(0, 0)
+    End Function
+
+    ''' <summary>
+    ''' Whether the worker timer's ticks come to enable (in this order) Apache start, Apache stop,
+    ''' MySQL start and MySQL stop as given. A process that was just stopped may linger a moment.
+    ''' </summary>
+    Private Function Follow(ByVal ParamArray enabled As Boolean()) As Boolean
+        Return World.WaitFor(Function()
+                                 Tick()
+                                 Return {Window.btn_adm_apache_start.Enabled, Window.btn_adm_apache_stop.Enabled, Window.btn_adm_mysql_start.Enabled, Window.btn_adm_mysql_stop.Enabled}.SequenceEqual(enabled)
+                             End Function)
     End Function
 
     Private Shared Function Field(ByVal target As Object, ByVal name As String) As Object
@@ -157,20 +175,17 @@ Public Class AdminTests
         Kill("apache/bin/httpd")
         Kill("mysql/bin/mysqld")
         Window.tab_adm.SelectedTab = Window.tab_adm_page4
-        Tick()
-        Assert.Equal({True, False, True, False}, Buttons())
+        Assert.True(Follow(True, False, True, False))
         Window.btn_adm_apache_start.PerformClick()
         Window.btn_adm_mysql_start.PerformClick()
         Assert.True(World.WaitFor(Function() Runs("apache/bin/httpd") AndAlso Client("mysql/bin/mysqladmin.exe", "-u root ping") = 0, 60))
         Using web As New Net.WebClient
             Assert.Contains("DayZ admin tool", web.DownloadString("http://localhost:78/dayz/"))
         End Using
-        Tick()
-        Assert.Equal({False, True, False, True}, Buttons())
+        Assert.True(Follow(False, True, False, True))
         Kill("apache/bin/httpd")
         Kill("mysql/bin/mysqld")
-        Tick()
-        Assert.Equal({True, False, True, False}, Buttons())
+        Assert.True(Follow(True, False, True, False))
         Assert.Empty(Boxes.Shown)
     End Sub
 
@@ -181,16 +196,12 @@ Public Class AdminTests
         Next
         StartServers(True)
         Window.tab_adm.SelectedTab = Window.tab_adm_page4
-        Tick()
-        Window.btn_adm_apache_stop.PerformClick()
-        Boxes.WaitFor(1)
-        Assert.StartsWith("Errorcode: 0x0024: Error while stopping Apache!", Boxes.Shown(0))
+        Assert.True(Follow(False, True, False, True))
+        Assert.StartsWith("Errorcode: 0x0024: Error while stopping Apache!", Press(Window.btn_adm_apache_stop, Tools.Apache_Stop))
         Assert.Equal({"""" & Paths.Path_XAMPP & "\apache\bin\pv"" -f -k httpd.exe -q",
                       "if exist """ & Paths.Path_XAMPP & "\apache\logs\httpd.pid"" (del """ & Paths.Path_XAMPP & "\apache\logs\httpd.pid"")"},
                      File.ReadAllLines(Paths.Path_Temp & "/apache_stop.bat"))
-        Window.btn_adm_mysql_stop.PerformClick()
-        Boxes.WaitFor(2)
-        Assert.StartsWith("Errorcode: 0x0024: Error while stopping MySQL!", Boxes.Shown(1))
+        Assert.Contains(" | Errorcode: 0x0024: Error while stopping MySQL!", Press(Window.btn_adm_mysql_stop, Tools.MySQL_Stop))
         Assert.Equal({"""" & Paths.Path_XAMPP & "\apache\bin\pv"" -f -k mysqld.exe -q",
                       "if exist """ & Paths.Path_XAMPP & "\mysql\data\%computername%.err"" (del """ & Paths.Path_XAMPP & "\mysql\data\%computername%.err"")",
                       "if exist """ & Paths.Path_XAMPP & "\mysql\data\mysql.pid"" (del """ & Paths.Path_XAMPP & "\mysql\data\mysql.pid"")"},
@@ -199,9 +210,7 @@ Public Class AdminTests
         File.WriteAllText(dump, "SELECT 1;" & vbLf)
         Window.tab_adm.SelectedTab = Window.tab_adm_page5
         ChooseFile(dump)
-        Window.btn_adm_restore_database.PerformClick()
-        Boxes.WaitFor(3)
-        Assert.StartsWith("Errorcode: 0x3025: Error while restoring the database: Exception!", Boxes.Shown(2))
+        Assert.Contains(" | Errorcode: 0x3025: Error while restoring the database: Exception!", Press(Window.btn_adm_restore_database, Tools.Restore_Database))
         Assert.Equal({"""" & Paths.Path_MySQL_Executable & """ --host=localhost --user=root --password="""" --port=3306 < """ & dump & """"},
                      File.ReadAllLines(Paths.Path_Temp & "/restoredatabase.bat"))
     End Sub
@@ -224,15 +233,14 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Backup_Database_dumps_the_database_by_hand_and_on_the_timer_and_fails_without_MySQL()
+    Public Sub Backup_Database_dumps_the_database_by_hand_and_on_the_timer()
         StartServers(False)
         Window.tab_adm.SelectedTab = Window.tab_adm_page5
         For Each f As String In Directory.GetFiles(Backup, "*.sql")
             File.Delete(f)
         Next
         Dim dumps As Func(Of String()) = Function() Directory.GetFiles(Backup, "*_dayz_chernarus_backup.sql")
-        Window.btn_adm_backup_database.PerformClick()
-        Assert.Equal("Sucess!: Sucessfully dumped database to backup directory!", Boxes.WaitFor(1))
+        Assert.Equal("Sucess!: Sucessfully dumped database to backup directory!", Press(Window.btn_adm_backup_database, Tools.Backup_Database))
         Assert.Matches("CREATE DATABASE .*`dayz_chernarus`", File.ReadAllText(dumps().Single))
         File.Delete(dumps().Single)
 
@@ -240,17 +248,17 @@ Public Class AdminTests
         Assert.Equal("Stop", Window.btn_adm_timer.Text)
         Assert.True(Window.timer_backup.Enabled)
         Assert.Equal(CInt(Program.Settings.Config_BackupInterval) * 60000, Window.timer_backup.Interval)
-        Assert.True(World.WaitFor(Function() Not Tools.Backup_Database.IsBusy))
         World.Raise(Window, "timer_backup_Tick")
         Assert.True(World.WaitFor(Function() dumps().Length = 1 AndAlso Not Tools.Backup_Database.IsBusy))
         Assert.Matches("CREATE DATABASE .*`dayz_chernarus`", File.ReadAllText(dumps().Single))
         Window.btn_adm_timer.PerformClick()
         Assert.Equal("Start", Window.btn_adm_timer.Text)
         Assert.False(Window.timer_backup.Enabled)
+        Assert.Single(Boxes.Shown)
 
+        ' mysqldump ends with exit code 2 when no server answers.
         Kill("mysql/bin/mysqld")
-        Window.btn_adm_backup_database.PerformClick()
-        Assert.Equal("Sucess!: Sucessfully dumped database to backup directory! | Errorcode: 0x1225: Error while dumping the database: MySQL is not running!", Boxes.WaitFor(2))
+        Assert.EndsWith(" | Errorcode: 0x1225: Error while dumping the database: MySQL is not running!", Press(Window.btn_adm_backup_database, Tools.Backup_Database))
     End Sub
 
     <Fact>
@@ -260,14 +268,12 @@ Public Class AdminTests
             File.Delete(f)
         Next
         Window.tab_adm.SelectedTab = Window.tab_adm_page5
-        Window.btn_adm_backup_config.PerformClick()
-        Assert.Equal("Sucess!: Sucessfully copied config file to backup directory!", Boxes.WaitFor(1))
+        Assert.Equal("Sucess!: Sucessfully copied config file to backup directory!", Press(Window.btn_adm_backup_config, Tools.Backup_Config))
         Dim copy As String = Directory.GetFiles(Backup, "*_config_backup.cfg").Single
         Assert.Equal(File.ReadAllText(config), File.ReadAllText(copy))
         File.AppendAllText(copy, "// restored" & vbLf)
         ChooseFile(copy)
-        Window.btn_adm_restore_config.PerformClick()
-        Assert.EndsWith(" | Sucess!: Sucessfully restored config file from backup directory!", Boxes.WaitFor(2))
+        Assert.EndsWith(" | Sucess!: Sucessfully restored config file from backup directory!", Press(Window.btn_adm_restore_config, Tools.Restore_Config))
         Assert.Equal(File.ReadAllText(copy), File.ReadAllText(config))
     End Sub
 
@@ -277,15 +283,12 @@ Public Class AdminTests
         StartServers(False)
         Sql("INSERT INTO dayz_chernarus.instance_vehicle (class_name, damage) VALUES ('Skoda', 1)")
         Window.tab_adm.SelectedTab = Window.tab_adm_page4
-        Window.btn_adm_generate.PerformClick()
-        Assert.Equal("Sucess!: Sucessfully generated new randomly damaged vehicles!", Boxes.WaitFor(1))
+        Assert.Equal("Sucess!: Sucessfully generated new randomly damaged vehicles!", Press(Window.btn_adm_generate, Tools.GenerateVehicles))
         ' --cleanup removed the destroyed vehicles.
         Assert.Equal("0", Sql("SELECT COUNT(*) FROM dayz_chernarus.instance_vehicle WHERE damage >= 1"))
-        Assert.True(World.WaitFor(Function() Not Tools.GenerateVehicles.IsBusy))
         Program.Settings.Database_Password_DayZ = "wrong"
         Try
-            Window.btn_adm_generate.PerformClick()
-            Assert.EndsWith(" | Errorcode: 0x1026: Error while generating vehicles: Unkown!", Boxes.WaitFor(2))
+            Assert.EndsWith(" | Errorcode: 0x1026: Error while generating vehicles: Unkown!", Press(Window.btn_adm_generate, Tools.GenerateVehicles))
         Finally
             Program.Settings.Database_Password_DayZ = password
         End Try
@@ -306,7 +309,6 @@ Public Class AdminTests
         Dim line As String = "Line " & Guid.NewGuid.ToString
         File.AppendAllText(rpt, line & vbLf)
         World.Raise(Window, "timer_monitor_Tick")
-        Assert.EndsWith(line & vbLf, Window.txt_adm_rpt.Text)
         Assert.Equal(File.ReadAllText(rpt), Window.txt_adm_rpt.Text)
 
         File.WriteAllText(log, "Reloaded " & Guid.NewGuid.ToString & vbLf)

@@ -3,10 +3,13 @@
 # mysql\bin\mysqld.exe, mysqladmin.exe, mysqldump.exe, mysql.exe, apache\bin\httpd.exe and
 # perl\bin\perl.exe. Each hands its arguments, with Windows paths made Linux paths (backslashes
 # to slashes, a drive letter dropped), to the real program from Debian: MariaDB's server (a copy
-# of it named mysqld, so that the process is "mysqld"), its clients (which reach the server
-# through the socket in the XAMPP folder when asked for host localhost), Apache (a copy named
+# of it named mysqld, so that the process is "mysqld"), its clients (given the socket in the
+# XAMPP folder, which they use for host localhost unless a port is named: then they use TCP on
+# 127.0.0.1, as the program's backup and restore do), Apache (a copy named
 # httpd, in the foreground with apache\conf\httpd.conf) and Perl (with the same socket for
-# DBD::mysql). The two servers run in a session of their own and write their output to logs.
+# DBD::mysql). The two servers run in a session of their own, forked off the wrapper (Mono names a
+# process that it started itself by the path it started, so the program would not find its own
+# "mysqld" or "httpd" under the wrapper's process id), and write their output to logs.
 xampp=$(cd "$(dirname "$0")/../.." && pwd)
 socket=$xampp/mysql/mysql.sock
 
@@ -21,13 +24,13 @@ done
 case ${0##*/} in
     mysqld.exe)
         exec >>"$xampp/mysql/data/mysql_error.log" 2>&1 </dev/null
-        exec setsid "$xampp/mysql/bin/mysqld" "${args[@]}" ;;
+        exec setsid -f "$xampp/mysql/bin/mysqld" "${args[@]}" ;;
     mysqladmin.exe|mysqldump.exe|mysql.exe)
         name=${0##*/}
         exec "/usr/bin/${name%.exe}" --socket="$socket" "${args[@]}" ;;
     httpd.exe)
         exec >>"$xampp/apache/logs/error.log" 2>&1 </dev/null
-        exec setsid "$xampp/apache/bin/httpd" -d "$xampp/apache" -f conf/httpd.conf -DFOREGROUND "${args[@]}" ;;
+        exec setsid -f "$xampp/apache/bin/httpd" -d "$xampp/apache" -f conf/httpd.conf -DFOREGROUND "${args[@]}" ;;
     perl.exe)
         MYSQL_UNIX_PORT=$socket exec /usr/bin/perl "${args[@]}" ;;
 esac
