@@ -43,23 +43,7 @@ Public Class ConfigTests
     End Sub
 
     Private Shared Function Snapshot() As Dictionary(Of String, String())
-        Return Files.ToDictionary(Function(f) f, Function(f) File.ReadAllLines(Server & "/" & f))
-    End Function
-
-    ''' <summary>
-    ''' The lines that differ from the snapshot, each as "file: new line"; no file gains or loses
-    ''' lines.
-    ''' </summary>
-    Private Shared Function Changed(ByVal before As Dictionary(Of String, String())) As String()
-        Dim result As New List(Of String)
-        For Each f As String In Files
-            Dim now As String() = File.ReadAllLines(Server & "/" & f)
-            Assert.Equal(before(f).Length, now.Length)
-            For i As Integer = 0 To now.Length - 1
-                If now(i) <> before(f)(i) Then result.Add(Path.GetFileName(f) & ": " & now(i))
-            Next
-        Next
-        Return result.ToArray
+        Return World.Snapshot(Files.Select(Function(f) Server & "/" & f))
     End Function
 
     ''' <summary>
@@ -128,21 +112,21 @@ Public Class ConfigTests
             form.num_conf_maxplayers.Value = 60
             form.txt_conf_portserver.Text = "2310"
             World.Raise(form, "btn_conf1_save_Click")
-            Assert.Equal({"config.cfg: hostname = ""Test Server"";", "config.cfg: maxPlayers = 60;", "config.php: $serverport = 2310;", ServerString("@DayZ;", "2310")}, Changed(before))
+            Assert.Equal({"config.cfg: hostname = ""Test Server"";", "config.cfg: maxPlayers = 60;", "config.php: $serverport = 2310;", ServerString("@DayZ;", "2310")}, World.Changed(before))
 
             before = Snapshot()
             form.txt_conf_passadmin.Text = "newadmin"
             form.txt_conf_passrcon.Text = "newrcon"
             form.num_conf_maxping.Value = 300
             World.Raise(form, "btn_conf2_save_Click")
-            Assert.Equal({"config.cfg: passwordAdmin = ""newadmin"";", "BEServer.cfg: MaxPing 300", "BEServer.cfg: RConPassword newrcon", "config.php: $rconpassword = ""newrcon"";"}, Changed(before))
+            Assert.Equal({"config.cfg: passwordAdmin = ""newadmin"";", "BEServer.cfg: MaxPing 300", "BEServer.cfg: RConPassword newrcon", "config.php: $rconpassword = ""newrcon"";"}, World.Changed(before))
 
             before = Snapshot()
             form.num_conf_viewdist.Value = 1200
             form.num_conf_minerrortosend.Value = 0.01D
             form.num_conf_maxvehicles.Value = 300
             World.Raise(form, "btn_conf3_save_Click")
-            Assert.Equal({"basic.cfg: MinErrorToSend = 0.01;", "Server.ArmA2OAProfile: viewDistance=1200;"}, Changed(before))
+            Assert.Equal({"basic.cfg: MinErrorToSend = 0.01;", "Server.ArmA2OAProfile: viewDistance=1200;"}, World.Changed(before))
             Assert.Equal("300", Program.Settings.Config_MaxVehicles)
             Assert.Empty(boxes.Shown)
         End Using
@@ -161,7 +145,7 @@ Public Class ConfigTests
             Assert.True(Holds("dayz_server_chernarus.bak", "dayz_server.pbo"))
             Assert.False(File.Exists(Server & "/addons/dayz_server_lingor.bak"))
             Assert.False(form.chk_conf_day.Checked)
-            Assert.Equal({"config.cfg: " & vbTab & vbTab & "template = dayz_1.lingor;", "config.php: $dbName = ""dayz_lingor"";", ServerString("@DayZ_Lingor;@DayZ_Lingor_Island;", "2302")}, Changed(before))
+            Assert.Equal({"config.cfg: " & vbTab & vbTab & "template = dayz_1.lingor;", "config.php: $dbName = ""dayz_lingor"";", ServerString("@DayZ_Lingor;@DayZ_Lingor_Island;", "2302")}, World.Changed(before))
 
             form.chk_conf_day.Checked = True
             World.Raise(form, "btn_conf1_save_Click")
@@ -179,11 +163,11 @@ Public Class ConfigTests
             Dim before = Snapshot()
             form.chk_conf_rmod.Checked = True
             World.Raise(form, "btn_conf1_save_Click")
-            Assert.Equal({"config.cfg: " & vbTab & vbTab & "template = rmod_1.chernarus;", ServerString("@DayZ;@rMod;", "2302")}, Changed(before))
+            Assert.Equal({"config.cfg: " & vbTab & vbTab & "template = rmod_1.chernarus;", ServerString("@DayZ;@rMod;", "2302")}, World.Changed(before))
             ' The security page writes config.cfg too, and keeps the rMod template.
             before = Snapshot()
             World.Raise(form, "btn_conf2_save_Click")
-            Assert.Empty(Changed(before))
+            Assert.Empty(World.Changed(before))
             ' Shown again, the panel reads rMod back from the template.
             form.tb_main.Value = 0
             form.tb_main.Value = 3

@@ -48,23 +48,7 @@ Public Class EarlierWindowTests
     End Sub
 
     Private Shared Function Snapshot() As Dictionary(Of String, String())
-        Return Files.ToDictionary(Function(f) f, Function(f) File.ReadAllLines(Server & "/" & f))
-    End Function
-
-    ''' <summary>
-    ''' The lines that differ from the snapshot, each as "file: new line"; no file gains or loses
-    ''' lines.
-    ''' </summary>
-    Private Shared Function Changed(ByVal before As Dictionary(Of String, String())) As String()
-        Dim result As New List(Of String)
-        For Each f As String In Files
-            Dim now As String() = File.ReadAllLines(Server & "/" & f)
-            Assert.Equal(before(f).Length, now.Length)
-            For i As Integer = 0 To now.Length - 1
-                If now(i) <> before(f)(i) Then result.Add(Path.GetFileName(f) & ": " & now(i))
-            Next
-        Next
-        Return result.ToArray
+        Return World.Snapshot(Files.Select(Function(f) Server & "/" & f))
     End Function
 
     ''' <summary>
@@ -73,7 +57,7 @@ Public Class EarlierWindowTests
     Private Shared Function Leaving(ByVal control As Control) As String()
         Dim before = Snapshot()
         World.Leave(control)
-        Return Changed(before)
+        Return World.Changed(before)
     End Function
 
     ''' <summary>
@@ -187,7 +171,7 @@ Public Class EarlierWindowTests
             Assert.Equal({ServerString("2", "2047"),
                           "config.php: " & vbTab & "$gamepath = """ & World.Tree & "/ArmA"";",
                           "config.php: " & vbTab & "$exepath = $gamepath.DS.""@DayZ_Blizzard"".DS.""config"".DS.$gameexe;",
-                          "config.php: " & vbTab & "$config = ""@DayZ_Blizzard"".DS.""config"".DS.""config.cfg"";"}, Changed(before))
+                          "config.php: " & vbTab & "$config = ""@DayZ_Blizzard"".DS.""config"".DS.""config.cfg"";"}, World.Changed(before))
             Assert.Empty(boxes.Shown)
             form.Close()
         End Using

@@ -59,6 +59,29 @@ Public Class World
         File.WriteAllText(server & "/xampp/htdocs/dayz/config.php", File.ReadAllText(Repo & "/stubs/tree/ArmA/@DayZ_Blizzard/xampp/htdocs/dayz/config.php").Replace("{ARMA}", Tree & "/ArmA"))
     End Sub
 
+    ''' <summary>
+    ''' The lines of each file, to compare with after a save.
+    ''' </summary>
+    Public Shared Function Snapshot(ByVal files As IEnumerable(Of String)) As Dictionary(Of String, String())
+        Return files.ToDictionary(Function(f) f, Function(f) File.ReadAllLines(f))
+    End Function
+
+    ''' <summary>
+    ''' The lines that differ from the snapshot, each as "file name: new line"; no file gains or
+    ''' loses lines.
+    ''' </summary>
+    Public Shared Function Changed(ByVal before As Dictionary(Of String, String())) As String()
+        Dim result As New List(Of String)
+        For Each f As String In before.Keys
+            Dim now As String() = File.ReadAllLines(f)
+            Assert.Equal(before(f).Length, now.Length)
+            For i As Integer = 0 To now.Length - 1
+                If now(i) <> before(f)(i) Then result.Add(Path.GetFileName(f) & ": " & now(i))
+            Next
+        Next
+        Return result.ToArray
+    End Function
+
     Public Shared Function Run(ByVal file As String, ByVal arguments As String) As Integer
         Using p As Process = Process.Start(New ProcessStartInfo(file, arguments) With {.UseShellExecute = False})
             p.WaitForExit()
