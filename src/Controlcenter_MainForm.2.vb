@@ -1087,6 +1087,10 @@ Partial Public Class Controlcenter_MainForm
     ''' </summary>
     Private Sub Config_CPUCount_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_CPUCount.Leave
         Configuration.CpuCount = Config_CPUCount.Value.ToString
+        SetServerString()
+    End Sub
+
+    Private Sub SetServerString()
         If Configuration.Template = "dayz.lingor" Then
             SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
         Else
@@ -1100,11 +1104,7 @@ Partial Public Class Controlcenter_MainForm
 
     Private Sub Config_MaxMem_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_MaxMem.Leave
         Configuration.MaxMemory = Config_MaxMem.Value.ToString
-        If Configuration.Template = "dayz.lingor" Then
-            SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
-        Else
-            SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ")
-        End If
+        SetServerString()
     End Sub
 
 #End Region

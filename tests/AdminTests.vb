@@ -10,7 +10,6 @@ Imports DayZ_Server_Controlcenter
 Public Class AdminTests
     Implements IDisposable
 
-    Private Const Key_Version As String = "HKEY_CURRENT_USER\Software\DayZ Server Controlcenter\Version"
     Private Shared ReadOnly XAMPP As String = World.Tree & "/ArmA/@DayZ_Blizzard/xampp"
     Private Shared ReadOnly Logs As String = World.Tree & "/ArmA/@DayZ_Blizzard/config"
     Private Shared ReadOnly Backup As String = World.Tree & "/Backup"
@@ -25,7 +24,7 @@ Public Class AdminTests
         World.ResetServerFiles()
         World.Configure()
         Directory.CreateDirectory(Backup)
-        Tools.RegWrite(Key_Version, Program.MyProject.Application.Info.Version.ToString)
+        Tools.RegWrite(World.Key_Version, Program.MyProject.Application.Info.Version.ToString)
         Window.Show()
         Window.tb_main.Value = 1
     End Sub

@@ -10,7 +10,6 @@ Imports DayZ_Server_Controlcenter
 Public Class EarlierWindowTests
     Implements IDisposable
 
-    Private Const Key_Version As String = "HKEY_CURRENT_USER\Software\DayZ Server Controlcenter\Version"
     Private Shared ReadOnly Server As String = World.Tree & "/ArmA/@DayZ_Blizzard"
     Private Shared ReadOnly Settings As String = World.Tree & "/Controlcenter/Settings.xml"
     Private Shared ReadOnly Files As String() = {"config/config.cfg", "config/basic.cfg", "config/Users/Server/Server.ArmA2OAProfile", "config/BattlEye/BEServer.cfg", "xampp/htdocs/dayz/config.php", "xampp/install/vehicles.pl"}
@@ -20,7 +19,7 @@ Public Class EarlierWindowTests
 
     Sub New()
         Reset()
-        Tools.RegWrite(Key_Version, Program.MyProject.Application.Info.Version.ToString)
+        Tools.RegWrite(World.Key_Version, Program.MyProject.Application.Info.Version.ToString)
     End Sub
 
     ''' <summary>
@@ -138,7 +137,7 @@ Public Class EarlierWindowTests
         End Using
         File.Delete(Settings)
         World.Configure()
-        Tools.RegWrite(Key_Version, "0.9.0.0")
+        Tools.RegWrite(World.Key_Version, "0.9.0.0")
         Try
             Using boxes As New MessageBoxes With {.Answer = DialogResult.Cancel}, form As New Controlcenter_MainForm
                 form.Show()
@@ -153,7 +152,7 @@ Public Class EarlierWindowTests
                 form.Close()
             End Using
         Finally
-            Tools.RegWrite(Key_Version, Program.MyProject.Application.Info.Version.ToString)
+            Tools.RegWrite(World.Key_Version, Program.MyProject.Application.Info.Version.ToString)
         End Try
     End Sub
 

@@ -14,6 +14,10 @@ Public Class World
     Implements IDisposable
 
     Public Shared ReadOnly Repo As String = FindRepo(Path.GetDirectoryName(GetType(World).Assembly.Location))
+    ''' <summary>
+    ''' Where the set-up wizard stores the installed version, which the windows' Load compares.
+    ''' </summary>
+    Public Const Key_Version As String = "HKEY_CURRENT_USER\Software\DayZ Server Controlcenter\Version"
     Public Shared ReadOnly Tree As String = Path.Combine(Path.GetTempPath, "dayz-tests-" & Process.GetCurrentProcess.Id)
 
     Private Shared Function FindRepo(ByVal dir As String) As String

@@ -3,13 +3,12 @@ Imports DayZ_Server_Controlcenter
 <Collection("Program")>
 Public Class MainFormTests
 
-    Private Const Key_Version As String = "HKEY_CURRENT_USER\Software\DayZ Server Controlcenter\Version"
     Private ReadOnly Version As String = Program.MyProject.Application.Info.Version.ToString
 
     Sub New()
         World.ResetServerFiles()
         Paths.Path_ArmA = World.Tree & "/ArmA"
-        Tools.RegWrite(Key_Version, Version)
+        Tools.RegWrite(World.Key_Version, Version)
     End Sub
 
     <Fact>
@@ -25,7 +24,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub Start_with_another_installed_version_asks_to_update()
-        Tools.RegWrite(Key_Version, "0.9.0.0")
+        Tools.RegWrite(World.Key_Version, "0.9.0.0")
         Using boxes As New MessageBoxes With {.Answer = DialogResult.No}, form As New MainForm
             form.Show()
             Assert.StartsWith("Warning!: It is highly recommended to update", boxes.WaitFor(1))
