@@ -25,6 +25,9 @@ Public Class ProgramTests
         World.Raise(Application, "MyApplication_Shutdown", Application, EventArgs.Empty)
         Program.Settings.Reload()
         Assert.Equal("123", Program.Settings.Config_MaxVehicles)
+        ' Settings the run never assigned keep their defaults.
+        Assert.Equal("@DayZ_Blizzard", Program.Settings.Path_Server)
+        Assert.Equal("http://localhost:78/dayz/", Program.Settings.Config_Adress_Admin)
         Program.MyProject.Application.Log.DefaultFileLogWriter.Flush()
         Assert.Contains("SHUTDOWN: Controlcenter closed", File.ReadAllText(Program.MyProject.Application.Log.DefaultFileLogWriter.FullLogFileName))
         Program.Settings.Config_MaxVehicles = "500"
