@@ -4,8 +4,9 @@ Imports System.IO
 ''' Holds the loaded lines of each server file, the line index of every key found in them, and the
 ''' current setting values. Each SetConfig_ method edits the list filled by the matching GetConfig_
 ''' method at the stored indexes and writes the whole list back. So the Get must run first, and the
-''' file must not gain or lose lines in between. An index whose key was never found keeps its
-''' earlier value, which is 0 before any read.
+''' file must not gain or lose lines in between. GetConfig_Config sets the index of a config.cfg
+''' key that it does not find to -1; any other index whose key was never found keeps its earlier
+''' value, which is 0 before any read.
 ''' </summary>
 Module Config
     'Config Arrays
@@ -161,12 +162,16 @@ Module Config
 
     ''' <summary>
     ''' Reads the main server config line by line, storing each recognised value and its line index.
-    ''' An exception stops the loop: values and indexes from lines already read stay, and the rest
-    ''' keep their earlier values.
+    ''' An exception stops the loop: values and indexes from lines already read stay, the rest keep
+    ''' their earlier values, and their indexes are -1.
     ''' </summary>
     Sub GetConfig_Config() 'Externe Config Einlesen
         My.Application.Log.WriteEntry(My.Computer.Clock.LocalTime & " INFO: Config Get '" & Paths.Path_ServerConfig & "'", TraceEventType.Information)
         Dim Counter As Integer
+        Index_Hostname = -1 : Index_Password = -1 : Index_AdminPassword = -1 : Index_MaxPlayers = -1 : Index_BattlEye = -1 : Index_ReportingIP = -1
+        Index_Message = -1 : Index_MessageInterval = -1 : Index_KickDuplicate = -1 : Index_VerifySignatures = -1 : Index_RegularCheck = -1 : Index_RequiredBuild = -1
+        Index_VonCodecQuality = -1 : Index_DisableVon = -1 : Index_Persistent = -1 : Index_doubleIdDetected = -1 : Index_OnUserConnected = -1 : Index_OnUserDisconnected = -1
+        Index_OnUnsignedData = -1 : Index_OnHackedData = -1 : Index_OnDifferentData = -1 : Index_Difficulty = -1 : Index_Template = -1
         Try
             Text_ServerConfig = New List(Of String)(File.ReadAllLines(Paths.Path_ServerConfig))
             For Each str As String In Text_ServerConfig
@@ -307,8 +312,9 @@ Module Config
                     ' Example: 'dayz_1.chernarus' gives ServerInstance "1" and Template
                     ' "dayz.chernarus". 'rmod_2.lingor' gives ServerInstance "2", rMod True and
                     ' Template "dayz.lingor". Only instance numbers 1 and 2 are folded back to the
-                    ' plain "dayz." name.
-                    ServerInstance = Template.Replace("dayz_", "").Replace("rmod_", "").Replace(".chernarus", "").Replace(".lingor", "")
+                    ' plain "dayz." name. A name without instance digits, such as 'dayz.chernarus',
+                    ' gives an empty ServerInstance.
+                    ServerInstance = Template.Replace("dayz_", "").Replace("rmod_", "").Replace(".chernarus", "").Replace(".lingor", "").Replace("dayz", "").Replace("rmod", "")
                     Template = Template.Replace("rmod_1", "dayz").Replace("rmod_2", "dayz")
                     Template = Template.Replace("dayz_1", "dayz").Replace("dayz_2", "dayz")
                     Index_Template = Counter
@@ -385,7 +391,9 @@ Module Config
             For Each str As String In Text_DifficultyConfig
                 ' Matches case-insensitively anywhere in the line, and the last line naming the
                 ' key wins.
-                If str.ToLower.Contains("viewdistance") Then
+                ' "preferredObjectViewDistance" also contains "viewdistance", so that line is
+                ' excluded.
+                If str.ToLower.Contains("viewdistance") And Not str.ToLower.Contains("objectviewdistance") Then
                     Index_ViewDistance = Counter
                     ViewDistance = SplitString(Text_DifficultyConfig.Item(Counter).Replace(" ", ""), CChar("="), CChar(";"))
                 End If
@@ -520,57 +528,58 @@ Module Config
         If File.Exists(Paths.Path_ServerConfig) Then
             My.Application.Log.WriteEntry(My.Computer.Clock.LocalTime & " INFO: Config Set '" & Paths.Path_ServerConfig & "'", TraceEventType.Information)
             Try
-                ' String.Replace throws on an empty search text, so a line whose quoted value is
-                ' empty cannot be swapped in place. It is rebuilt from the key name instead, which
-                ' drops anything else that stood on that line.
-                If Not SplitString(Text_ServerConfig.Item(Index_Hostname), CChar(""""), CChar("""")) = String.Empty Then
+                ' A key that the file lacks (index -1) is left out. String.Replace throws on an
+                ' empty search text, so a line whose quoted value is empty cannot be swapped in
+                ' place. It is rebuilt from the key name instead, which drops anything else that
+                ' stood on that line.
+                If Index_Hostname <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_Hostname), CChar(""""), CChar("""")) = String.Empty Then
                     Text_ServerConfig.Item(Index_Hostname) = Text_ServerConfig.Item(Index_Hostname).Replace(SplitString(Text_ServerConfig.Item(Index_Hostname), CChar(""""), CChar("""")), Hostname)
-                Else
+                ElseIf Index_Hostname <> -1 Then
                     Text_ServerConfig.Item(Index_Hostname) = "hostname = """ & Hostname & """;"
                 End If
-                If Not SplitString(Text_ServerConfig.Item(Index_Password), CChar(""""), CChar("""")) = String.Empty Then
-                    Text_ServerConfig.Item(Index_Password) = Text_ServerConfig.Item(Index_Password).Replace(SplitString(Text_ServerConfig.Item(Index_Password), CChar(""""), CChar("""")), Password)
-                Else
+                If Index_Password <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_Password), CChar(""""), CChar("""")) = String.Empty Then
+                    Text_ServerConfig.Item(Index_Password) = Text_ServerConfig.Item(Index_Password).Replace("""" & SplitString(Text_ServerConfig.Item(Index_Password), CChar(""""), CChar("""")) & """", """" & Password & """")
+                ElseIf Index_Password <> -1 Then
                     Text_ServerConfig.Item(Index_Password) = "password = """ & Password & """;"
                 End If
-                If Not SplitString(Text_ServerConfig.Item(Index_AdminPassword), CChar(""""), CChar("""")) = String.Empty Then
-                    Text_ServerConfig.Item(Index_AdminPassword) = Text_ServerConfig.Item(Index_AdminPassword).Replace(SplitString(Text_ServerConfig.Item(Index_AdminPassword), CChar(""""), CChar("""")), AdminPassword)
-                Else
+                If Index_AdminPassword <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_AdminPassword), CChar(""""), CChar("""")) = String.Empty Then
+                    Text_ServerConfig.Item(Index_AdminPassword) = Text_ServerConfig.Item(Index_AdminPassword).Replace("""" & SplitString(Text_ServerConfig.Item(Index_AdminPassword), CChar(""""), CChar("""")) & """", """" & AdminPassword & """")
+                ElseIf Index_AdminPassword <> -1 Then
                     Text_ServerConfig.Item(Index_AdminPassword) = "passwordAdmin = """ & AdminPassword & """;"
                 End If
-                If Not SplitString(Text_ServerConfig.Item(Index_RegularCheck), CChar(""""), CChar("""")) = String.Empty Then
+                If Index_RegularCheck <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_RegularCheck), CChar(""""), CChar("""")) = String.Empty Then
                     Text_ServerConfig.Item(Index_RegularCheck) = Text_ServerConfig.Item(Index_RegularCheck).Replace(SplitString(Text_ServerConfig.Item(Index_RegularCheck), CChar(""""), CChar("""")), RegularCheck)
-                Else
+                ElseIf Index_RegularCheck <> -1 Then
                     Text_ServerConfig.Item(Index_RegularCheck) = "regularCheck = """ & RegularCheck & """;"
                 End If
-                If Not SplitString(Text_ServerConfig.Item(Index_doubleIdDetected), CChar(""""), CChar("""")) = String.Empty Then
+                If Index_doubleIdDetected <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_doubleIdDetected), CChar(""""), CChar("""")) = String.Empty Then
                     Text_ServerConfig.Item(Index_doubleIdDetected) = Text_ServerConfig.Item(Index_doubleIdDetected).Replace(SplitString(Text_ServerConfig.Item(Index_doubleIdDetected), CChar(""""), CChar("""")), DoubleIdDetected)
-                Else
+                ElseIf Index_doubleIdDetected <> -1 Then
                     Text_ServerConfig.Item(Index_doubleIdDetected) = "doubleIdDetected = """ & DoubleIdDetected & """;"
                 End If
-                If Not SplitString(Text_ServerConfig.Item(Index_OnUserConnected), CChar(""""), CChar("""")) = String.Empty Then
+                If Index_OnUserConnected <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_OnUserConnected), CChar(""""), CChar("""")) = String.Empty Then
                     Text_ServerConfig.Item(Index_OnUserConnected) = Text_ServerConfig.Item(Index_OnUserConnected).Replace(SplitString(Text_ServerConfig.Item(Index_OnUserConnected), CChar(""""), CChar("""")), onUserConnected)
-                Else
+                ElseIf Index_OnUserConnected <> -1 Then
                     Text_ServerConfig.Item(Index_OnUserConnected) = "onUserConnected = """ & onUserConnected & """;"
                 End If
-                If Not SplitString(Text_ServerConfig.Item(Index_OnUserDisconnected), CChar(""""), CChar("""")) = String.Empty Then
+                If Index_OnUserDisconnected <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_OnUserDisconnected), CChar(""""), CChar("""")) = String.Empty Then
                     Text_ServerConfig.Item(Index_OnUserDisconnected) = Text_ServerConfig.Item(Index_OnUserDisconnected).Replace(SplitString(Text_ServerConfig.Item(Index_OnUserDisconnected), CChar(""""), CChar("""")), onUserDisconnected)
-                Else
+                ElseIf Index_OnUserDisconnected <> -1 Then
                     Text_ServerConfig.Item(Index_OnUserDisconnected) = "onUserDisconnected = """ & onUserDisconnected & """;"
                 End If
-                If Not SplitString(Text_ServerConfig.Item(Index_OnUnsignedData), CChar(""""), CChar("""")) = String.Empty Then
+                If Index_OnUnsignedData <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_OnUnsignedData), CChar(""""), CChar("""")) = String.Empty Then
                     Text_ServerConfig.Item(Index_OnUnsignedData) = Text_ServerConfig.Item(Index_OnUnsignedData).Replace(SplitString(Text_ServerConfig.Item(Index_OnUnsignedData), CChar(""""), CChar("""")), onUnsignedData)
-                Else
+                ElseIf Index_OnUnsignedData <> -1 Then
                     Text_ServerConfig.Item(Index_OnUnsignedData) = "onUnsignedData = """ & onUnsignedData & """;"
                 End If
-                If Not SplitString(Text_ServerConfig.Item(Index_OnHackedData), CChar(""""), CChar("""")) = String.Empty Then
+                If Index_OnHackedData <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_OnHackedData), CChar(""""), CChar("""")) = String.Empty Then
                     Text_ServerConfig.Item(Index_OnHackedData) = Text_ServerConfig.Item(Index_OnHackedData).Replace(SplitString(Text_ServerConfig.Item(Index_OnHackedData), CChar(""""), CChar("""")), onHackedData)
-                Else
+                ElseIf Index_OnHackedData <> -1 Then
                     Text_ServerConfig.Item(Index_OnHackedData) = "onHackedData = """ & onHackedData & """;"
                 End If
-                If Not SplitString(Text_ServerConfig.Item(Index_OnDifferentData), CChar(""""), CChar("""")) = String.Empty Then
+                If Index_OnDifferentData <> -1 AndAlso Not SplitString(Text_ServerConfig.Item(Index_OnDifferentData), CChar(""""), CChar("""")) = String.Empty Then
                     Text_ServerConfig.Item(Index_OnDifferentData) = Text_ServerConfig.Item(Index_OnDifferentData).Replace(SplitString(Text_ServerConfig.Item(Index_OnDifferentData), CChar(""""), CChar("""")), onDifferentData)
-                Else
+                ElseIf Index_OnDifferentData <> -1 Then
                     Text_ServerConfig.Item(Index_OnDifferentData) = "onDifferentData = """ & onDifferentData & """;"
                 End If
                 ' The old value is looked up in the space-stripped line but replaced in the
@@ -596,12 +605,14 @@ Module Config
                 Else
                     Text_ServerConfig.Item(Index_Persistent) = Text_ServerConfig.Item(Index_Persistent).Replace(SplitString(Text_ServerConfig.Item(Index_Persistent).Replace(" ", ""), CChar("="), CChar(";")), "0")
                 End If
+                ' An empty ServerInstance writes the name without instance digits.
+                Dim Instance As String = If(ServerInstance = String.Empty, "", "_" & ServerInstance)
                 If Text_ServerConfig.Item(Index_Template).Contains("""") Then
                     ' The line's own quoted or bare form decides how it is edited. Template
                     ' "dayz.chernarus" with ServerInstance "1" is written as "dayz_1.chernarus".
-                    Text_ServerConfig.Item(Index_Template) = Text_ServerConfig.Item(Index_Template).Replace(SplitString(Text_ServerConfig.Item(Index_Template), CChar(""""), CChar("""")), Template.Replace("dayz", "dayz_" & ServerInstance).Replace("rmod", "rmod_" & ServerInstance))
+                    Text_ServerConfig.Item(Index_Template) = Text_ServerConfig.Item(Index_Template).Replace(SplitString(Text_ServerConfig.Item(Index_Template), CChar(""""), CChar("""")), Template.Replace("dayz", "dayz" & Instance).Replace("rmod", "rmod" & Instance))
                 Else
-                    Text_ServerConfig.Item(Index_Template) = Text_ServerConfig.Item(Index_Template).Replace(SplitString(Text_ServerConfig.Item(Index_Template).Replace(" ", ""), CChar("="), CChar(";")), Template.Replace("dayz", "dayz_" & ServerInstance).Replace("rmod", "rmod_" & ServerInstance))
+                    Text_ServerConfig.Item(Index_Template) = Text_ServerConfig.Item(Index_Template).Replace(SplitString(Text_ServerConfig.Item(Index_Template).Replace(" ", ""), CChar("="), CChar(";")), Template.Replace("dayz", "dayz" & Instance).Replace("rmod", "rmod" & Instance))
                 End If
                 ' These lines assume the line's current value is not empty. An empty one makes
                 ' Replace throw, the catch shows 0x1122, and the file is not written, because the
@@ -633,17 +644,16 @@ Module Config
         If File.Exists(Paths.Path_ServerCfg) Then
             My.Application.Log.WriteEntry(My.Computer.Clock.LocalTime & " INFO: Config Set '" & Paths.Path_ServerCfg & "'", TraceEventType.Information)
             Try
-                ' Values are written back as held, with no conversion from the local decimal
-                ' separator. An empty current value in a line makes Replace throw, and nothing is
-                ' written.
+                ' Decimal values go back with a dot, whatever the local decimal separator. An empty
+                ' current value in a line makes Replace throw, and nothing is written.
                 Text_ServerCfg.Item(Index_MaxCustomFileSize) = Text_ServerCfg.Item(Index_MaxCustomFileSize).Replace(SplitString(Text_ServerCfg.Item(Index_MaxCustomFileSize).Replace(" ", ""), CChar("="), CChar(";")), MaxCustomFileSize)
                 Text_ServerCfg.Item(Index_MinBandwidth) = Text_ServerCfg.Item(Index_MinBandwidth).Replace(SplitString(Text_ServerCfg.Item(Index_MinBandwidth).Replace(" ", ""), CChar("="), CChar(";")), MinBandwidth)
                 Text_ServerCfg.Item(Index_MaxBandwidth) = Text_ServerCfg.Item(Index_MaxBandwidth).Replace(SplitString(Text_ServerCfg.Item(Index_MaxBandwidth).Replace(" ", ""), CChar("="), CChar(";")), MaxBandwidth)
                 Text_ServerCfg.Item(Index_MaxMessagesSent) = Text_ServerCfg.Item(Index_MaxMessagesSent).Replace(SplitString(Text_ServerCfg.Item(Index_MaxMessagesSent).Replace(" ", ""), CChar("="), CChar(";")), MaxMessagesSent)
                 Text_ServerCfg.Item(Index_MaxSizeGuaranteed) = Text_ServerCfg.Item(Index_MaxSizeGuaranteed).Replace(SplitString(Text_ServerCfg.Item(Index_MaxSizeGuaranteed).Replace(" ", ""), CChar("="), CChar(";")), MaxSizeGuaranteed)
                 Text_ServerCfg.Item(Index_MaxSizeNonguaranteed) = Text_ServerCfg.Item(Index_MaxSizeNonguaranteed).Replace(SplitString(Text_ServerCfg.Item(Index_MaxSizeNonguaranteed).Replace(" ", ""), CChar("="), CChar(";")), MaxSizeNonguaranteed)
-                Text_ServerCfg.Item(Index_MinErrorToSend) = Text_ServerCfg.Item(Index_MinErrorToSend).Replace(SplitString(Text_ServerCfg.Item(Index_MinErrorToSend).Replace(" ", ""), CChar("="), CChar(";")), MinErrorToSend)
-                Text_ServerCfg.Item(Index_MinErrorToSendNear) = Text_ServerCfg.Item(Index_MinErrorToSendNear).Replace(SplitString(Text_ServerCfg.Item(Index_MinErrorToSendNear).Replace(" ", ""), CChar("="), CChar(";")), MinErrorToSendNear)
+                Text_ServerCfg.Item(Index_MinErrorToSend) = Text_ServerCfg.Item(Index_MinErrorToSend).Replace(SplitString(Text_ServerCfg.Item(Index_MinErrorToSend).Replace(" ", ""), CChar("="), CChar(";")), MinErrorToSend.Replace(",", "."))
+                Text_ServerCfg.Item(Index_MinErrorToSendNear) = Text_ServerCfg.Item(Index_MinErrorToSendNear).Replace(SplitString(Text_ServerCfg.Item(Index_MinErrorToSendNear).Replace(" ", ""), CChar("="), CChar(";")), MinErrorToSendNear.Replace(",", "."))
                 File.WriteAllLines(Paths.Path_ServerCfg, Text_ServerCfg.ToArray)
             Catch ex As Exception
                 My.Application.Log.WriteEntry("An exception occured!", TraceEventType.Critical)
@@ -707,14 +717,14 @@ Module Config
                 ' The port is written bare, not quoted, and the line is rebuilt whole.
                 Text_AdminToolConfig.Item(Index_Tool_ServerPort) = "$serverport = " & ServerPort & ";"
                 If Not SplitString(Text_AdminToolConfig.Item(Index_Tool_RconPassword), CChar(""""), CChar("""")) = String.Empty Then
-                    Text_AdminToolConfig.Item(Index_Tool_RconPassword) = Text_AdminToolConfig.Item(Index_Tool_RconPassword).Replace(SplitString(Text_AdminToolConfig.Item(Index_Tool_RconPassword), CChar(""""), CChar("""")), RConPassword)
+                    Text_AdminToolConfig.Item(Index_Tool_RconPassword) = Text_AdminToolConfig.Item(Index_Tool_RconPassword).Replace("""" & SplitString(Text_AdminToolConfig.Item(Index_Tool_RconPassword), CChar(""""), CChar("""")) & """", """" & RConPassword & """")
                 Else
                     Text_AdminToolConfig.Item(Index_Tool_RconPassword) = "$rconpassword = """ & RConPassword & """;"
                 End If
                 If Not SplitString(Text_AdminToolConfig.Item(Index_Tool_DatabasePassword), CChar(""""), CChar("""")) = String.Empty Then
                     ' The database password comes from the application settings, not from a field
                     ' of this module.
-                    Text_AdminToolConfig.Item(Index_Tool_DatabasePassword) = Text_AdminToolConfig.Item(Index_Tool_DatabasePassword).Replace(SplitString(Text_AdminToolConfig.Item(Index_Tool_DatabasePassword), CChar(""""), CChar("""")), My.Settings.Database_Password_DayZ)
+                    Text_AdminToolConfig.Item(Index_Tool_DatabasePassword) = Text_AdminToolConfig.Item(Index_Tool_DatabasePassword).Replace("""" & SplitString(Text_AdminToolConfig.Item(Index_Tool_DatabasePassword), CChar(""""), CChar("""")) & """", """" & My.Settings.Database_Password_DayZ & """")
                 Else
                     Text_AdminToolConfig.Item(Index_Tool_DatabasePassword) = "$password = """ & My.Settings.Database_Password_DayZ & """;"
                 End If

@@ -13,8 +13,13 @@ Module Configuration
     ''' "%boat%" with limit "6" and chance "0.65".
     ''' </summary>
     Public List_VehicleNames As New List(Of String)(New String() {"%boat%", "%civil%", "A10", "ATV%", "car%", "hilux%", "Ikarus%", "Landrover%", "Lada%", "M1030", "Old_bike%", "PBX", "S1203%", "Skoda%", "SUV%", "Tractor", "TT650%", "UAZ%", "UH1H%", "UralCivil", "UralCivil2", "V3S_Civ", "Volha%", "VWGolf"})
-    Public List_VehicleLimits As New List(Of String)(New String() {"6", "3", "1", "3", "5", "3", "3", "3", "2", "1", "10", "1", "4", "3", "1", "3", "1", "4", "4", "3", "2", "2", "3", "2"})
-    Public List_VehicleChances As New List(Of String)(New String() {"0.65", "0.55", "0.1", "0.7", "0.75", "0.55", "0.55", "0.55", "0.45", "0.45", "0.95", "0.55", "0.55", "0.65", "0.45", "0.55", "0.7", "0.65", "0.25", "0.55", "0.45", "0.55", "0.55", "0.6"})
+    ''' <summary>
+    ''' All limits and chances, from which Config_VehicleList_Leave trims the two lists below.
+    ''' </summary>
+    Public ReadOnly Vehicle_Limits As String() = {"6", "3", "1", "3", "5", "3", "3", "3", "2", "1", "10", "1", "4", "3", "1", "3", "1", "4", "4", "3", "2", "2", "3", "2"}
+    Public ReadOnly Vehicle_Chances As String() = {"0.65", "0.55", "0.1", "0.7", "0.75", "0.55", "0.55", "0.55", "0.45", "0.45", "0.95", "0.55", "0.55", "0.65", "0.45", "0.55", "0.7", "0.65", "0.25", "0.55", "0.45", "0.55", "0.55", "0.6"}
+    Public List_VehicleLimits As New List(Of String)(Vehicle_Limits)
+    Public List_VehicleChances As New List(Of String)(Vehicle_Chances)
 
     Public Text_ServerConfig As List(Of String)
     Public Text_ServerCfg As List(Of String)
@@ -287,7 +292,7 @@ Module Configuration
                     MaxSizeNonguaranteed = SplitString(Text_ServerCfg(index).Replace(" ", ""), "="c, ";"c)
                     Index_MaxSizeNonguaranteed = index
                 End If
-                If Line.Contains("MinErrorToSend") Then
+                If Line.Contains("MinErrorToSend") And Not Line.Contains("MinErrorToSendNear") Then
                     MinErrorToSend = SplitString(Text_ServerCfg(index).Replace(" ", ""), "="c, ";"c)
                     Index_MinErrorToSend = index
                 End If
@@ -315,7 +320,9 @@ Module Configuration
 
             For Each line As String In Text_DifficultyConfig
 
-                If line.ToLower.Contains("viewdistance") Then
+                ' "preferredObjectViewDistance" also contains "viewdistance", so that line is
+                ' excluded.
+                If line.ToLower.Contains("viewdistance") And Not line.ToLower.Contains("objectviewdistance") Then
                     ViewDistance = SplitString(Text_DifficultyConfig(index).Replace(" ", ""), "="c, ";"c)
                     Index_ViewDistance = index
                 End If
@@ -416,10 +423,9 @@ Module Configuration
                 End If
 
                 If line.Contains("$serverstring =") Xor line.Contains("$serverstring=") Then
-                    ' "-maxMem=" is 8 characters, so taking 12 leaves 4: "-maxMem=1578" gives
-                    ' "1578". Only a four-digit value is read in full. If "-maxMem" is absent,
-                    ' IndexOf returns -1 and Substring throws.
-                    MaxMemory = Text_AdminToolConfig(index).Substring(Text_AdminToolConfig(index).IndexOf("-maxMem"), 12).Replace("-maxMem=", "")
+                    ' The value runs from "-maxMem=" to the next quote or space: -maxMem=1578"; gives
+                    ' "1578". If "-maxMem" is absent, IndexOf returns -1 and Substring throws.
+                    MaxMemory = Text_AdminToolConfig(index).Substring(Text_AdminToolConfig(index).IndexOf("-maxMem")).Replace("-maxMem=", "").Split(""""c, " "c)(0)
                     ' "-cpuCount=" is 10 characters, so taking 11 leaves one digit: "-cpuCount=2"
                     ' gives "2".
                     CpuCount = Text_AdminToolConfig(index).Substring(Text_AdminToolConfig(index).IndexOf("-cpuCount"), 11).Replace("-cpuCount=", "")
@@ -469,7 +475,7 @@ Module Configuration
                         ' value cannot be replaced in place. The line is rebuilt from
                         ' StandardValue instead: StandardValue "hostname" with Value "X" gives
                         ' `hostname = "X";`.
-                        If Not SplitString(Text_ServerConfig(Index), """"c, """"c) = "" Then Text_ServerConfig(Index) = Text_ServerConfig(Index).Replace(SplitString(Text_ServerConfig(Index), """"c, """"c), Value) Else Text_ServerConfig(Index) = StandardValue + " = " + """" + Value + """" + ";"
+                        If Not SplitString(Text_ServerConfig(Index), """"c, """"c) = "" Then Text_ServerConfig(Index) = Text_ServerConfig(Index).Replace("""" + SplitString(Text_ServerConfig(Index), """"c, """"c) + """", """" + Value + """") Else Text_ServerConfig(Index) = StandardValue + " = " + """" + Value + """" + ";"
                     Case Index_Message
                         Text_ServerConfig(Index) = Text_ServerConfig(Index).Replace(SplitString(Text_ServerConfig(Index), "{"c, "}"c), Value)
                     Case Index_DisableVon

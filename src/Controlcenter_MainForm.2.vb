@@ -45,8 +45,8 @@ Partial Public Class Controlcenter_MainForm
         ' Prepare some patches against older versions
         If Configuration.Template = "dayz.lingor" Then
             ' Every start writes the server string chosen by Template, so any earlier value in
-            ' this field is replaced. This form is comma-separated.
-            SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor, @DayZ_Lingor_Island")
+            ' this field is replaced.
+            SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
         Else
             SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ")
         End If
@@ -371,13 +371,13 @@ Partial Public Class Controlcenter_MainForm
 #Region "Backup"
 
     Private Sub Button_BackupDatabase_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Backup_Database.Click
-        ' RunWorkerAsync throws InvalidOperationException while the worker is still busy, so the
-        ' previous run must have finished first.
-        Backup_Database.RunWorkerAsync()
+        ' RunWorkerAsync throws InvalidOperationException while the worker is still busy, so a
+        ' click before the previous run has finished starts no other.
+        If Backup_Database.IsBusy = False Then Backup_Database.RunWorkerAsync()
     End Sub
 
     Private Sub Button_BackupConfig_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Backup_Config.Click
-        Backup_Config.RunWorkerAsync()
+        If Backup_Config.IsBusy = False Then Backup_Config.RunWorkerAsync()
     End Sub
 
 #End Region
@@ -841,8 +841,6 @@ Partial Public Class Controlcenter_MainForm
         ' Templates other than these two leave the server string as it was.
         Select Case Config_Template.SelectedItem
             Case "dayz.lingor"
-                ' This form is semicolon-separated, while Controlcenter_Start writes the
-                ' comma-separated form on the next launch.
                 SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ_Lingor;@DayZ_Lingor_Island")
             Case "dayz.chernarus"
                 SetConfiguration_DayZAdmin(Index_ToolServerString, "@DayZ")
@@ -904,6 +902,10 @@ Partial Public Class Controlcenter_MainForm
         Dim counter2 As Integer
         Dim counter3 As Integer
 
+        ' Both lists start again from all their entries, so a second leave does not trim them twice.
+        List_VehicleLimits = New List(Of String)(Vehicle_Limits)
+        List_VehicleChances = New List(Of String)(Vehicle_Chances)
+
         counter = 0
         ' List_VehicleLimits must line up one-to-one with Config_VehicleList.Items when this runs,
         ' so the same index refers to the same vehicle in both. Each RemoveAt shifts later entries
@@ -913,8 +915,6 @@ Partial Public Class Controlcenter_MainForm
             ' IndexOf returns the first match, so if a name appears twice, both passes read the
             ' check state of its first occurrence.
             If Config_VehicleList.GetItemChecked(Config_VehicleList.Items.IndexOf(item)) = False Then
-                ' If the list is already shorter than the item list, the wrong entries are dropped
-                ' or RemoveAt throws ArgumentOutOfRangeException.
                 List_VehicleLimits.RemoveAt(Config_VehicleList.Items.IndexOf(item) - counter)
                 counter += 1
             End If

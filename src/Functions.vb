@@ -25,9 +25,11 @@ NextStep:
         Try
             Dim request As System.Net.WebRequest = System.Net.WebRequest.Create(page) 'Arranges the request 
             request.Method = "GET" 'Uses the GET method
-            Dim response As System.Net.WebResponse = request.GetResponse 'Gets the response
-            Dim reader As New System.IO.StreamReader(response.GetResponseStream) 'Gets the stream for our response
-            Return reader.ReadToEnd 'Reads the content
+            Using response As System.Net.WebResponse = request.GetResponse 'Gets the response
+                Using reader As New System.IO.StreamReader(response.GetResponseStream) 'Gets the stream for our response
+                    Return reader.ReadToEnd 'Reads the content
+                End Using
+            End Using
         Catch ex As Exception
             ' Any failure, including an unreachable host, yields this text instead of an
             ' exception.
@@ -51,27 +53,27 @@ NextStep:
     Public Sub ConfigRead()
         ' Without the file, every setting keeps its current value.
         If IO.File.Exists(Paths.Path_Controlcenter & "\Settings.xml") Then 'Checks whether the configuration file exists
-            Dim objReader = New Xml.XmlTextReader(Paths.Path_Controlcenter & "\Settings.xml")
-            ' No external resources such as DTDs are resolved while parsing.
-            objReader.XmlResolver = Nothing
-            While objReader.Read = True 'Reads the whole XML file
-                Select Case objReader.NodeType
-                    Case Xml.XmlNodeType.Element 'Only reads elements
-                        ' ReadInnerXml moves the reader past the element's end tag, so the checks
-                        ' below it see the next node. An element is read only if it follows
-                        ' whitespace or comes in the order ConfigWrite writes.
-                        If objReader.Name = "Path_ArmA" Then Paths.Path_ArmA = objReader.ReadInnerXml.ToString
-                        If objReader.Name = "Path_Backup" Then Paths.Path_Backup = objReader.ReadInnerXml.ToString
-                        If objReader.Name = "Directory_Server" Then Directory_Server = objReader.ReadInnerXml.ToString
-                        If objReader.Name = "Password_Root" Then Password_Root = objReader.ReadInnerXml.ToString
-                        If objReader.Name = "Password_DayZ" Then Password_DayZ = objReader.ReadInnerXml.ToString
-                        If objReader.Name = "Database_Name" Then Database_Name = objReader.ReadInnerXml.ToString
-                        If objReader.Name = "Database_Port" Then Database_Port = objReader.ReadInnerXml.ToString
-                        If objReader.Name = "Database_Instance" Then Database_Instance = objReader.ReadInnerXml.ToString
-                        If objReader.Name = "Config_MaxVehicles" Then Configuration.MaxVehicles = objReader.ReadInnerXml.ToString
-                End Select
-            End While
-            objReader.Close()
+            Using objReader = New Xml.XmlTextReader(Paths.Path_Controlcenter & "\Settings.xml")
+                ' No external resources such as DTDs are resolved while parsing.
+                objReader.XmlResolver = Nothing
+                While objReader.Read = True 'Reads the whole XML file
+                    Select Case objReader.NodeType
+                        Case Xml.XmlNodeType.Element 'Only reads elements
+                            ' ReadInnerXml moves the reader past the element's end tag, so the checks
+                            ' below it see the next node. An element is read only if it follows
+                            ' whitespace or comes in the order ConfigWrite writes.
+                            If objReader.Name = "Path_ArmA" Then Paths.Path_ArmA = objReader.ReadInnerXml.ToString
+                            If objReader.Name = "Path_Backup" Then Paths.Path_Backup = objReader.ReadInnerXml.ToString
+                            If objReader.Name = "Directory_Server" Then Directory_Server = objReader.ReadInnerXml.ToString
+                            If objReader.Name = "Password_Root" Then Password_Root = objReader.ReadInnerXml.ToString
+                            If objReader.Name = "Password_DayZ" Then Password_DayZ = objReader.ReadInnerXml.ToString
+                            If objReader.Name = "Database_Name" Then Database_Name = objReader.ReadInnerXml.ToString
+                            If objReader.Name = "Database_Port" Then Database_Port = objReader.ReadInnerXml.ToString
+                            If objReader.Name = "Database_Instance" Then Database_Instance = objReader.ReadInnerXml.ToString
+                            If objReader.Name = "Config_MaxVehicles" Then Configuration.MaxVehicles = objReader.ReadInnerXml.ToString
+                    End Select
+                End While
+            End Using
         End If
     End Sub
     Public Sub ConfigWrite()

@@ -220,6 +220,8 @@ Partial Public Class MainForm
     ''' Each tick appends only the text that is new since the previous tick to the RPT view.
     ''' </summary>
     Private Sub timer_monitor_Tick(sender As System.Object, e As System.EventArgs) Handles timer_monitor.Tick
+        ' A tick whose read fails or is skipped appends nothing.
+        NewLogLines = ""
         If System.IO.File.Exists(Paths.Path_Logfile_Rpt) Then
 
             'read logfile
@@ -472,11 +474,12 @@ Partial Public Class MainForm
 
 #Region "Administration - Database Backup/Restore"
     Private Sub btn_adm_backup_database_Click(sender As System.Object, e As System.EventArgs) Handles btn_adm_backup_database.Click
-        Tools.Backup_Database.RunWorkerAsync()
+        ' As on the timer's tick, a click while a backup still runs starts no other.
+        If Tools.Backup_Database.IsBusy = False Then Tools.Backup_Database.RunWorkerAsync()
     End Sub
 
     Private Sub btn_adm_backup_config_Click(sender As System.Object, e As System.EventArgs) Handles btn_adm_backup_config.Click
-        Tools.Backup_Config.RunWorkerAsync()
+        If Tools.Backup_Config.IsBusy = False Then Tools.Backup_Config.RunWorkerAsync()
     End Sub
 
     Private Sub btn_adm_restore_database_Click(sender As System.Object, e As System.EventArgs) Handles btn_adm_restore_database.Click

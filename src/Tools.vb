@@ -168,11 +168,17 @@ Module Tools
             End If
             MySQL_Update_Password_Process.WorkingDirectory = Paths.Path_XAMPP & "\mysql\bin"
             MySQL_Update_Password_Process.WindowStyle = ProcessWindowStyle.Hidden
-            ' Process.Start does not wait for mysqladmin, so the setting below changes as soon as
-            ' the launch succeeds, whatever mysqladmin's result.
-            Process.Start(MySQL_Update_Password_Process)
-            My.Settings.Database_Password_Root = e.Argument
-            My.Application.Log.WriteEntry("MySQL Password changed.", TraceEventType.Information)
+            ' The setting changes only when mysqladmin has changed the password.
+            Dim Password_Process As Process = Process.Start(MySQL_Update_Password_Process)
+            Password_Process.WaitForExit()
+            If Password_Process.ExitCode = 0 Then
+                My.Settings.Database_Password_Root = e.Argument
+                My.Application.Log.WriteEntry("MySQL Password changed.", TraceEventType.Information)
+            Else
+                My.Application.Log.WriteEntry("An error occured!", TraceEventType.Critical)
+                My.Application.Log.WriteEntry("Exit code: " & Password_Process.ExitCode, TraceEventType.Error)
+                MessageBox.Show("Error while changing the MySQL password: Unknown!", "Errorcode: 0x0029", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         Catch ex As Exception
             My.Application.Log.WriteEntry("An exception occured!", TraceEventType.Critical)
             My.Application.Log.WriteException(ex)
@@ -283,7 +289,7 @@ Module Tools
         Dim Restore_Process As New Process
 
         Try
-            Using RestoreProcessFile As New StreamWriter(Paths.Path_Temp & "\restoredatabase.bat", True)
+            Using RestoreProcessFile As New StreamWriter(Paths.Path_Temp & "\restoredatabase.bat", False)
                 ' mysql reads SQL only from standard input, so the "<" redirection needs cmd,
                 ' which is why this runs as a batch file. The dump was made with --databases, so
                 ' it carries its own CREATE DATABASE and USE statements and no database name is
@@ -348,7 +354,7 @@ Module Tools
             GenerationProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             GenerationProcess.Start()
             My.Application.Log.WriteEntry(My.Computer.Clock.LocalTime & " INFO: Vehicle Generation Scrip started", TraceEventType.Information)
-            GenerationProcess.WaitForExit(2000)
+            GenerationProcess.WaitForExit()
             If GenerationProcess.ExitCode = 0 Then
                 My.Application.Log.WriteEntry("Vehicle script exited with code 0", TraceEventType.Information)
                 MessageBox.Show("Sucessfully generated new randomly damaged vehicles!", "Sucess!", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -432,9 +438,11 @@ L0: Return False
         Try
             Dim request = System.Net.WebRequest.Create(page)
             request.Method = "GET"
-            Dim response = request.GetResponse
-            Dim reader As New System.IO.StreamReader(response.GetResponseStream)
-            Return reader.ReadToEnd
+            Using response = request.GetResponse
+                Using reader As New System.IO.StreamReader(response.GetResponseStream)
+                    Return reader.ReadToEnd
+                End Using
+            End Using
         Catch ex As Exception
             Return "Not available"
         End Try
@@ -484,6 +492,7 @@ L0: Return False
                         End Select
                 End Select
             Loop
+            aReader.Close()
         End If
     End Sub
 

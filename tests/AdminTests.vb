@@ -158,7 +158,7 @@ Public Class AdminTests
 
     ''' <summary>
     ''' Enters the password in the MainPassword dialog that the button opens, saves it and waits
-    ''' for the worker.
+    ''' for the worker, with the window hidden as in Press.
     ''' </summary>
     Private Sub ChangePassword(ByVal password As String)
         Answer("MainPassword", Sub(f)
@@ -166,7 +166,9 @@ Public Class AdminTests
                                    CType(f, MainPassword).btn_save.PerformClick()
                                End Sub)
         Window.btn_adm_pass_mysql.PerformClick()
+        Window.Hide()
         Assert.True(World.WaitFor(Function() Not Tools.MySQL_Update_Password.IsBusy))
+        Window.Show()
     End Sub
 
     <Fact>
@@ -190,9 +192,11 @@ Public Class AdminTests
 
     <Fact>
     Public Sub Apache_stop_MySQL_stop_and_database_restore_leave_the_batch_file_that_Windows_would_run()
-        For Each bat As String In {"apache_stop.bat", "mysql_stop.bat", "restoredatabase.bat"}
+        For Each bat As String In {"apache_stop.bat", "mysql_stop.bat"}
             File.Delete(Paths.Path_Temp & "/" & bat)
         Next
+        ' A batch file that an earlier failed restore left behind is not run again.
+        File.WriteAllText(Paths.Path_Temp & "/restoredatabase.bat", "stale restore" & vbCrLf)
         StartServers(True)
         Window.tab_adm.SelectedTab = Window.tab_adm_page4
         Assert.True(Follow(False, True, False, True))
@@ -229,6 +233,16 @@ Public Class AdminTests
         Assert.Equal("", Program.Settings.Database_Password_Root)
         Assert.True(World.WaitFor(Function() Client("mysql/bin/mysql.exe", "-u root -e ""SELECT 1""") = 0))
         Assert.Empty(Boxes.Shown)
+        ' mysqladmin refuses a wrong current password: the stored one stays.
+        Program.Settings.Database_Password_Root = "wrong"
+        Try
+            ChangePassword("Other secret")
+            Assert.Equal("wrong", Program.Settings.Database_Password_Root)
+            Assert.StartsWith("Errorcode: 0x0029: Error while changing the MySQL password", Boxes.WaitFor(1))
+        Finally
+            Program.Settings.Database_Password_Root = ""
+        End Try
+        Assert.Equal(0, Client("mysql/bin/mysql.exe", "-u root -e ""SELECT 1"""))
     End Sub
 
     <Fact>
@@ -239,6 +253,8 @@ Public Class AdminTests
             File.Delete(f)
         Next
         Dim dumps As Func(Of String()) = Function() Directory.GetFiles(Backup, "*_dayz_chernarus_backup.sql")
+        ' A second click while the first backup runs starts no other.
+        Window.btn_adm_backup_database.PerformClick()
         Assert.Equal("Sucess!: Sucessfully dumped database to backup directory!", Press(Window.btn_adm_backup_database, Tools.Backup_Database))
         Assert.Matches("CREATE DATABASE .*`dayz_chernarus`", File.ReadAllText(dumps().Single))
         File.Delete(dumps().Single)
@@ -290,6 +306,14 @@ Public Class AdminTests
             Assert.EndsWith(" | Errorcode: 0x1026: Error while generating vehicles: Unkown!", Press(Window.btn_adm_generate, Tools.GenerateVehicles))
         Finally
             Program.Settings.Database_Password_DayZ = password
+        End Try
+        ' A script that runs longer than two seconds is waited for.
+        Dim script As String = XAMPP & "/install/vehicles.pl", text As String = File.ReadAllText(script)
+        File.WriteAllText(script, text.Replace("use strict;", "use strict;" & vbLf & "sleep 3;"))
+        Try
+            Assert.EndsWith(" | Sucess!: Sucessfully generated new randomly damaged vehicles!", Press(Window.btn_adm_generate, Tools.GenerateVehicles))
+        Finally
+            File.WriteAllText(script, text)
         End Try
     End Sub
 

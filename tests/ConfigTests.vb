@@ -85,16 +85,21 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
-    Public Sub Panel_shows_basic_cfg_decimals_with_the_local_separator()
+    Public Sub Panel_shows_basic_cfg_decimals_with_the_local_separator_and_saves_them_with_dots()
         ' Windows keeps the separator of the user's culture in the registry.
         Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Tools.RegWrite(Key_Decimal, ",")
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Try
-            Using form As New MainForm
+            Using boxes As New MessageBoxes, form As New MainForm
                 form.tb_main.Value = 3
                 Assert.Equal(0.005D, form.num_conf_minerrortosend.Value)
                 Assert.Equal(0.02D, form.num_conf_minerrortosendnear.Value)
+                Dim before = Snapshot()
+                form.num_conf_minerrortosend.Value = 0.01D
+                World.Raise(form, "btn_conf3_save_Click")
+                Assert.Equal({"basic.cfg: MinErrorToSend = 0.01;"}, World.Changed(before))
+                Assert.Empty(boxes.Shown)
             End Using
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = culture
@@ -128,6 +133,26 @@ Public Class ConfigTests
             World.Raise(form, "btn_conf3_save_Click")
             Assert.Equal({"basic.cfg: MinErrorToSend = 0.01;", "Server.ArmA2OAProfile: viewDistance=1200;"}, World.Changed(before))
             Assert.Equal("300", Program.Settings.Config_MaxVehicles)
+            Assert.Empty(boxes.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Saves_leave_the_lines_of_keys_that_the_files_lack_or_write_otherwise()
+        ' config.cfg without regularCheck and with a template without instance digits, a profile
+        ' with another key that names the view distance.
+        Dim config As String = Server & "/config/config.cfg", profile As String = Server & "/config/Users/Server/Server.ArmA2OAProfile"
+        File.WriteAllLines(config, File.ReadAllLines(config).Where(Function(l) Not l.StartsWith("regularCheck")).Select(Function(l) l.Replace("dayz_1.chernarus", "dayz.chernarus")))
+        File.AppendAllText(profile, "preferredObjectViewDistance=1000;" & vbLf)
+        Using boxes As New MessageBoxes, form As New MainForm
+            form.tb_main.Value = 3
+            Assert.Equal(1500D, form.num_conf_viewdist.Value)
+            Dim before = Snapshot()
+            form.txt_conf_hostname.Text = "Test Server"
+            World.Raise(form, "btn_conf1_save_Click")
+            form.num_conf_viewdist.Value = 1200
+            World.Raise(form, "btn_conf3_save_Click")
+            Assert.Equal({"config.cfg: hostname = ""Test Server"";", "Server.ArmA2OAProfile: viewDistance=1200;", ServerString("@DayZ;", "2302")}, World.Changed(before))
             Assert.Empty(boxes.Shown)
         End Using
     End Sub

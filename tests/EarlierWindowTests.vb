@@ -60,10 +60,11 @@ Public Class EarlierWindowTests
     End Function
 
     ''' <summary>
-    ''' The admin tool's server string line as the earlier window writes it (Chernarus mods).
+    ''' The admin tool's server string line as the earlier window writes it (Chernarus mods unless
+    ''' others are given).
     ''' </summary>
-    Private Shared Function ServerString(ByVal cpus As String, ByVal memory As String) As String
-        Return "config.php: " & vbTab & "$serverstring = "" -beta=Expansion"".DS.""beta;Expansion"".DS.""beta"".DS.""Expansion -mod=@DayZ;@DayZ_Blizzard -name=Server -config=@DayZ_Blizzard"".DS.""config"".DS.""config.cfg -cfg=@DayZ_Blizzard"".DS.""config"".DS.""basic.cfg -profiles=@DayZ_Blizzard"".DS.""config -cpuCount=" & cpus & " -maxMem=" & memory & """;"
+    Private Shared Function ServerString(ByVal cpus As String, ByVal memory As String, Optional ByVal mods As String = "@DayZ;") As String
+        Return "config.php: " & vbTab & "$serverstring = "" -beta=Expansion"".DS.""beta;Expansion"".DS.""beta"".DS.""Expansion -mod=" & mods & "@DayZ_Blizzard -name=Server -config=@DayZ_Blizzard"".DS.""config"".DS.""config.cfg -cfg=@DayZ_Blizzard"".DS.""config"".DS.""basic.cfg -profiles=@DayZ_Blizzard"".DS.""config -cpuCount=" & cpus & " -maxMem=" & memory & """;"
     End Function
 
     ''' <summary>
@@ -159,7 +160,8 @@ Public Class EarlierWindowTests
     <Fact>
     Public Sub Start_with_the_same_version_starts_the_servers_rewrites_config_php_and_opens_both_browsers()
         StopServers()
-        Dim php As String = Server & "/xampp/htdocs/dayz/config.php"
+        Dim php As String = Server & "/xampp/htdocs/dayz/config.php", config As String = Server & "/config/config.cfg"
+        File.WriteAllText(config, File.ReadAllText(config).Replace("dayz_1.chernarus", "dayz.lingor"))
         Dim before = Snapshot()
         File.WriteAllText(php, File.ReadAllText(php).Replace("""123456""", """stale""").Replace("""dayz_chernarus""", """stale_db"""))
         Using boxes As New MessageBoxes, form As New Controlcenter_MainForm
@@ -167,7 +169,7 @@ Public Class EarlierWindowTests
             Assert.True(form.BackgroundWorker.Enabled)
             Assert.Equal(New Uri(Paths.Adress_AdminTool), form.Browser_AdminTool.Url)
             Assert.Equal(New Uri(Paths.Adress_Chive), form.Browser_Chive.Url)
-            Assert.Equal({ServerString("2", "2047"),
+            Assert.Equal({ServerString("2", "2047", "@DayZ_Lingor;@DayZ_Lingor_Island;"),
                           "config.php: " & vbTab & "$gamepath = """ & World.Tree & "/ArmA"";",
                           "config.php: " & vbTab & "$exepath = $gamepath.DS.""@DayZ_Blizzard"".DS.""config"".DS.$gameexe;",
                           "config.php: " & vbTab & "$config = ""@DayZ_Blizzard"".DS.""config"".DS.""config.cfg"";"}, World.Changed(before))
@@ -229,6 +231,8 @@ Public Class EarlierWindowTests
 
     <Fact>
     Public Sub Leaving_each_field_changes_its_line_and_max_vehicles_lands_in_Settings_xml_on_closing()
+        ' Another key of the profile names the view distance too.
+        File.AppendAllText(Server & "/config/Users/Server/Server.ArmA2OAProfile", "preferredObjectViewDistance=1000;" & vbLf)
         Using boxes As New MessageBoxes, form As New Controlcenter_MainForm
             Open(form)
             Fire(form.Button_Menu_Configuration, "OnClick")
@@ -254,6 +258,8 @@ Public Class EarlierWindowTests
             Assert.Equal({"vehicles.pl: my @vehicles = (""%boat%"",""%civil%"",""ATV%"",""car%"",""hilux%"",""Ikarus%"",""Landrover%"",""Lada%"",""M1030"",""Old_bike%"",""PBX"",""S1203%"",""Skoda%"",""SUV%"",""Tractor"",""TT650%"",""UAZ%"",""UH1H%"",""UralCivil"",""UralCivil2"",""V3S_Civ"",""Volha%"",""VWGolf"");",
                           "vehicles.pl: my @vehicleLimits = (6,3,3,5,3,3,3,2,1,10,1,4,3,1,3,1,4,4,3,2,2,3,2);",
                           "vehicles.pl: my @chances = (0.65,0.55,0.7,0.75,0.55,0.55,0.55,0.45,0.45,0.95,0.55,0.55,0.65,0.45,0.55,0.7,0.65,0.25,0.55,0.45,0.55,0.55,0.6);"}, Leaving(form.Config_VehicleList))
+            ' Left again unchanged, the list writes the same lines.
+            Assert.Empty(Leaving(form.Config_VehicleList))
             form.Config_MaxVehicles.Value = 321
             Assert.Empty(Leaving(form.Config_MaxVehicles))
             form.Close()
@@ -308,7 +314,7 @@ Public Class EarlierWindowTests
     End Sub
 
     <Fact>
-    Public Sub Backup_timer_writes_a_database_dump_without_a_box()
+    Public Sub Backup_timer_writes_a_database_dump_without_a_box_and_a_click_with_one()
         Program.Settings.Path_Backup = World.Tree & "/Backup-earlier"
         Using boxes As New MessageBoxes, form As New Controlcenter_MainForm
             Open(form)
@@ -317,6 +323,13 @@ Public Class EarlierWindowTests
             Dim dump As String = Directory.GetFiles(World.Tree & "/Backup-earlier", "*_dayz_chernarus_backup.sql").Single
             Assert.Contains("CREATE DATABASE /*!32312 IF NOT EXISTS*/ `dayz_chernarus`", File.ReadAllText(dump))
             Assert.Empty(boxes.Shown)
+            ' A second click while the first backup by hand runs starts no other; the window is
+            ' hidden while the worker's box shows, as Mono's drawing is not thread-safe.
+            Fire(form.Button_Backup_Database, "OnClick")
+            Fire(form.Button_Backup_Database, "OnClick")
+            form.Hide()
+            Assert.True(World.WaitFor(Function() Not Tools.Backup_Database.IsBusy, 60))
+            Assert.Equal("Sucess!: Sucessfully dumped database to backup directory!", boxes.WaitFor(1))
             form.Close()
         End Using
     End Sub
