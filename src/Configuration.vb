@@ -423,8 +423,9 @@ Module Configuration
                 End If
 
                 If line.Contains("$serverstring =") Xor line.Contains("$serverstring=") Then
-                    ' The value runs from "-maxMem=" to the next quote or space: -maxMem=1578"; gives
-                    ' "1578". If "-maxMem" is absent, IndexOf returns -1 and Substring throws.
+                    ' The value runs from "-maxMem=" to the next quote or space, so -maxMem=1578";
+                    ' gives "1578". If "-maxMem" is absent, IndexOf returns -1 and Substring
+                    ' throws.
                     MaxMemory = Text_AdminToolConfig(index).Substring(Text_AdminToolConfig(index).IndexOf("-maxMem")).Replace("-maxMem=", "").Split(""""c, " "c)(0)
                     ' "-cpuCount=" is 10 characters, so taking 11 leaves one digit: "-cpuCount=2"
                     ' gives "2".
