@@ -152,9 +152,9 @@ Partial Class Controlcenter_MainForm
         Me.Label_MaxSizeNonguaranteed = New System.Windows.Forms.Label
         Me.Label_MaxSizeGuaranteed = New System.Windows.Forms.Label
         Me.Label_MaxMessagesSent = New System.Windows.Forms.Label
-        Me.BackgroundWorker = New System.Windows.Forms.Timer(Me.components)
+        Me.ServiceStateTimer = New System.Windows.Forms.Timer(Me.components)
         Me.Dialog_Path_Backup = New System.Windows.Forms.FolderBrowserDialog
-        Me.MonitoringWorker = New System.Windows.Forms.Timer(Me.components)
+        Me.MonitoringTimer = New System.Windows.Forms.Timer(Me.components)
         Me.BackupTimer = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox_Administration_Timer = New System.Windows.Forms.GroupBox
         Me.Label_TimerInterval = New System.Windows.Forms.Label
@@ -1912,9 +1912,9 @@ Partial Class Controlcenter_MainForm
         Me.Label_MaxMessagesSent.TabIndex = 2
         Me.Label_MaxMessagesSent.Text = "Maximum Messages Sent:"
         '
-        'BackgroundWorker
+        'ServiceStateTimer
         '
-        Me.BackgroundWorker.Interval = 1000
+        Me.ServiceStateTimer.Interval = 1000
         '
         'Dialog_Path_Backup
         '

@@ -19,7 +19,7 @@ Partial Public Class Controlcenter_MainForm
         Config_Path_Backup.Text = Paths.Path_Backup
 
         ' Start timers if not allready running
-        If BackgroundWorker.Enabled = False Then BackgroundWorker.Start()
+        If ServiceStateTimer.Enabled = False Then ServiceStateTimer.Start()
 
         ' Starting database if not allready running and not busy to start/stop
         ' Yes, i know this complares are bad, but it will work for now, i am sure about it
@@ -445,12 +445,12 @@ Partial Public Class Controlcenter_MainForm
     ''' follows it.
     ''' </summary>
     Private Sub Button_StartMonitoring_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Button_StartMonitoring.LinkClicked
-        If MonitoringWorker.Enabled Then
-            MonitoringWorker.Stop()
+        If MonitoringTimer.Enabled Then
+            MonitoringTimer.Stop()
             Button_StartMonitoring.Text = "arma2oaserver.rpt (Start monitoring)"
         Else
             If File.Exists(Paths.Path_Logfile_Rpt) Then
-                MonitoringWorker.Start()
+                MonitoringTimer.Start()
                 Button_StartMonitoring.Text = "arma2oaserver.rpt (Stop monitoring)"
             Else
                 MsgBox("Unable to find the logfile!" & vbNewLine & vbNewLine & Paths.Path_Logfile_Rpt, MsgBoxStyle.Exclamation, "Warning!")
@@ -458,7 +458,7 @@ Partial Public Class Controlcenter_MainForm
         End If
     End Sub
 
-    Private Sub MonitoringWorker_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MonitoringWorker.Tick
+    Private Sub MonitoringTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MonitoringTimer.Tick
         If File.Exists(Paths.Path_Logfile_Rpt) Then
             Try
                 ' The server keeps the log open for writing, so it is shared for reading and writing.
@@ -531,7 +531,7 @@ Partial Public Class Controlcenter_MainForm
     ''' Each service offers only Start or only Stop, as its process is running or not. The buttons
     ''' are refreshed only while the administration panel is visible.
     ''' </summary>
-    Private Sub BackgroundWorker_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackgroundWorker.Tick
+    Private Sub ServiceStateTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ServiceStateTimer.Tick
         If Panel_Administration.Visible Then
             Dim Apache_Running As Boolean = Tools.GetProcessState("httpd")
             Button_Apache_Start.Enabled = Not Apache_Running

@@ -24,10 +24,9 @@ Partial Public Class Controlcenter_MainForm
     Friend WithEvents Button_MySQL_Stop As System.Windows.Forms.Button
     Friend WithEvents Button_MySQL_Start As System.Windows.Forms.Button
     ''' <summary>
-    ''' This is a Windows Forms Timer, not a worker thread. Its Tick runs on the UI thread, so
-    ''' handlers may touch controls directly but must not block.
+    ''' Its Tick runs on the UI thread, so handlers may touch controls directly but must not block.
     ''' </summary>
-    Friend WithEvents BackgroundWorker As System.Windows.Forms.Timer
+    Friend WithEvents ServiceStateTimer As System.Windows.Forms.Timer
     Friend WithEvents Config_Template As System.Windows.Forms.ComboBox
     Friend WithEvents Label_Template As System.Windows.Forms.Label
     Friend WithEvents Config_CPUCount As System.Windows.Forms.NumericUpDown
@@ -49,7 +48,7 @@ Partial Public Class Controlcenter_MainForm
     Friend WithEvents Tabs_Administration_Page_Logs As System.Windows.Forms.TabPage
     Friend WithEvents LogText_ServerLog As System.Windows.Forms.RichTextBox
     Friend WithEvents LogText_RptLog As System.Windows.Forms.RichTextBox
-    Friend WithEvents MonitoringWorker As System.Windows.Forms.Timer
+    Friend WithEvents MonitoringTimer As System.Windows.Forms.Timer
     Friend WithEvents Button_StartMonitoring As System.Windows.Forms.LinkLabel
     Friend WithEvents Label_LoginNote As System.Windows.Forms.Label
     Friend WithEvents Config_DayTimeMode As System.Windows.Forms.CheckBox
@@ -81,7 +80,7 @@ Partial Public Class Controlcenter_MainForm
     ''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Stop the timer before saving so no further Tick is raised while the form is closing.
-        If BackgroundWorker.Enabled Then BackgroundWorker.Stop()
+        If ServiceStateTimer.Enabled Then ServiceStateTimer.Stop()
         ' This runs on every close, whichever of setup, update or start ran at load, so settings
         ' are saved in every case.
         ConfigWrite()

@@ -134,7 +134,7 @@ Public Class EarlierWindowTests
             form.Show()
             Assert.Equal("Error!: Please install the server with the Set Up Wizard before using the Controlcenter!", boxes.WaitFor(1))
             Assert.True(World.WaitFor(Function() form.IsDisposed))
-            Assert.False(form.BackgroundWorker.Enabled)
+            Assert.False(form.ServiceStateTimer.Enabled)
         End Using
         File.Delete(Settings)
         World.Configure()
@@ -148,7 +148,7 @@ Public Class EarlierWindowTests
             Using boxes As New MessageBoxes With {.Answer = DialogResult.OK}, form As New Controlcenter_MainForm
                 Open(form)
                 Assert.StartsWith("Warning!: It is highly recommended", boxes.WaitFor(1))
-                Assert.True(form.BackgroundWorker.Enabled)
+                Assert.True(form.ServiceStateTimer.Enabled)
                 Assert.Equal(New Uri(Paths.Adress_AdminTool), form.Browser_AdminTool.Url)
                 form.Close()
             End Using
@@ -166,7 +166,7 @@ Public Class EarlierWindowTests
         File.WriteAllText(php, File.ReadAllText(php).Replace("""123456""", """stale""").Replace("""dayz_chernarus""", """stale_db"""))
         Using boxes As New MessageBoxes, form As New Controlcenter_MainForm
             Open(form)
-            Assert.True(form.BackgroundWorker.Enabled)
+            Assert.True(form.ServiceStateTimer.Enabled)
             Assert.Equal(New Uri(Paths.Adress_AdminTool), form.Browser_AdminTool.Url)
             Assert.Equal(New Uri(Paths.Adress_Chive), form.Browser_Chive.Url)
             Assert.Equal({ServerString("2", "2047", "@DayZ_Lingor;@DayZ_Lingor_Island;"),
@@ -298,13 +298,13 @@ Public Class EarlierWindowTests
             Fire(form.Button_Menu_Administration, "OnClick")
             Fire(form.Button_Menu_Logs, "OnClick")
             Click(form.Button_StartMonitoring)
-            Assert.True(form.MonitoringWorker.Enabled)
-            Fire(form.MonitoringWorker, "OnTick")
+            Assert.True(form.MonitoringTimer.Enabled)
+            Fire(form.MonitoringTimer, "OnTick")
             File.AppendAllText(Paths.Path_Logfile_Rpt, "19:40:00 ""New line " & Guid.NewGuid.ToString & """" & vbLf)
-            Fire(form.MonitoringWorker, "OnTick")
+            Fire(form.MonitoringTimer, "OnTick")
             Assert.Equal(File.ReadAllText(Paths.Path_Logfile_Rpt), form.LogText_RptLog.Text)
             Click(form.Button_StartMonitoring)
-            Assert.False(form.MonitoringWorker.Enabled)
+            Assert.False(form.MonitoringTimer.Enabled)
             Assert.Equal("", form.LogText_ServerLog.Text)
             Click(form.Button_ReloadServerLog)
             Assert.Equal(File.ReadAllText(Paths.Path_Logfile_Server), form.LogText_ServerLog.Text)
@@ -340,10 +340,10 @@ Public Class EarlierWindowTests
             Open(form)
             Fire(form.Button_Menu_Administration, "OnClick")
             Dim buttons As Func(Of Boolean()) = Function() {form.Button_Apache_Start.Enabled, form.Button_Apache_Stop.Enabled, form.Button_MySQL_Start.Enabled, form.Button_MySQL_Stop.Enabled}
-            Fire(form.BackgroundWorker, "OnTick")
+            Fire(form.ServiceStateTimer, "OnTick")
             Assert.Equal({False, True, False, True}, buttons())
             StopServers()
-            Fire(form.BackgroundWorker, "OnTick")
+            Fire(form.ServiceStateTimer, "OnTick")
             Assert.Equal({True, False, True, False}, buttons())
             Assert.Empty(boxes.Shown)
             form.Close()
