@@ -898,15 +898,14 @@ Partial Public Class Controlcenter_MainForm
 #Region "List"
 
     Private Sub Config_VehicleList_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config_VehicleList.Leave
-        Dim counter As Integer
-        Dim counter2 As Integer
-        Dim counter3 As Integer
+        Dim RemovedLimits As Integer
+        Dim RemovedChances As Integer
 
         ' Both lists start again from all their entries, so a second leave does not trim them twice.
         List_VehicleLimits = New List(Of String)(Vehicle_Limits)
         List_VehicleChances = New List(Of String)(Vehicle_Chances)
 
-        counter = 0
+        RemovedLimits = 0
         ' List_VehicleLimits must line up one-to-one with Config_VehicleList.Items when this runs,
         ' so the same index refers to the same vehicle in both. Each RemoveAt shifts later entries
         ' down by one, so the item's index is reduced by the number already removed. Example: with
@@ -915,29 +914,27 @@ Partial Public Class Controlcenter_MainForm
             ' IndexOf returns the first match, so if a name appears twice, both passes read the
             ' check state of its first occurrence.
             If Config_VehicleList.GetItemChecked(Config_VehicleList.Items.IndexOf(item)) = False Then
-                List_VehicleLimits.RemoveAt(Config_VehicleList.Items.IndexOf(item) - counter)
-                counter += 1
+                List_VehicleLimits.RemoveAt(Config_VehicleList.Items.IndexOf(item) - RemovedLimits)
+                RemovedLimits += 1
             End If
         Next
 
-        counter2 = 0
+        RemovedChances = 0
         ' This is the same index-shifting removal as above, applied to List_VehicleChances, which
         ' has to follow the same order and length.
         For Each item As String In Config_VehicleList.Items
             If Config_VehicleList.GetItemChecked(Config_VehicleList.Items.IndexOf(item)) = False Then
-                List_VehicleChances.RemoveAt(Config_VehicleList.Items.IndexOf(item) - counter2)
-                counter2 += 1
+                List_VehicleChances.RemoveAt(Config_VehicleList.Items.IndexOf(item) - RemovedChances)
+                RemovedChances += 1
             End If
         Next
 
-        counter3 = 0
         ' List_Vehicles is rebuilt from scratch in display order, so after this step all three
         ' lists hold only checked vehicles in the same order.
         List_Vehicles.Clear()
         For Each item As String In Config_VehicleList.Items
             If Config_VehicleList.GetItemChecked(Config_VehicleList.Items.IndexOf(item)) = True Then
                 List_Vehicles.Add(item)
-                counter3 += 1
             End If
         Next
 

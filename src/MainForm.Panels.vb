@@ -120,8 +120,6 @@ Partial Public Class MainForm
 
 #Region "Timer"
     Private Sub timer_worker_Tick(sender As System.Object, e As System.EventArgs) Handles timer_worker.Tick
-        Dim ServerRunning As Boolean = True
-
         ' A reading outside the bar's Minimum..Maximum throws on assignment. The Catch then skips
         ' the remaining readings in this block for the current tick.
         Try
@@ -183,9 +181,7 @@ Partial Public Class MainForm
                 btn_adm_apache_stop.Enabled = False
                 pbr_adm_apache.Style = ProgressBarStyle.Blocks
 
-            ElseIf apache_process = ServerRunning Then
-                ' ServerRunning is always True, so this branch is simply the running case, where
-                ' only Stop is offered.
+            ElseIf apache_process = True Then
                 btn_adm_apache_start.Enabled = False
                 btn_adm_apache_stop.Enabled = True
                 pbr_adm_apache.Style = ProgressBarStyle.Marquee
@@ -199,7 +195,7 @@ Partial Public Class MainForm
                 btn_adm_mysql_stop.Enabled = False
                 pbr_adm_mysql.Style = ProgressBarStyle.Blocks
 
-            ElseIf mysql_process = ServerRunning Then
+            ElseIf mysql_process = True Then
                 btn_adm_mysql_start.Enabled = False
                 btn_adm_mysql_stop.Enabled = True
                 pbr_adm_mysql.Style = ProgressBarStyle.Marquee
@@ -250,8 +246,6 @@ Partial Public Class MainForm
 
         'write new lines and update current file info variables
         _lastFileSize = _newLength
-        Dim NewInfoString As String = _lastFileSize.ToString
-        Dim NewModTime As String = _lastModifiedTime.ToShortDateString + " " + _lastModifiedTime.ToLongTimeString
 
         If NewLogLines.Length = 0 Then
             Dim LastLFRIndex As Integer = NewLogLines.LastIndexOf(vbCr)

@@ -18,12 +18,6 @@ Partial Public Class MainForm
 
     Private NewLogLines As String = ""
 
-    ''' <summary>
-    ''' Field initializers run before the body of Sub New, so this reads the report log's write time
-    ''' at construction. If that file does not exist yet, File.GetLastWriteTime returns a fixed
-    ''' placeholder time rather than throwing.
-    ''' </summary>
-    Private _lastModifiedTime As DateTime = File.GetLastWriteTime(Path_Logfile_Rpt)
     Private _lastFileSize As Long = 0L
     Private _newLength As Long = 0L
 

@@ -44,7 +44,7 @@ Module Tools
     ''' Holds only the most recently docked window, so ReleaseApplicationAsChild frees just that
     ''' one.
     ''' </summary>
-    Dim h As IntPtr
+    Dim DockedWindow As IntPtr
 
 #End Region
 
@@ -384,11 +384,11 @@ Module Tools
         Dim app As Process = System.Diagnostics.Process.GetProcessesByName(CallingApplication)(0)
 
         ' MainWindowHandle is zero until the process has a visible main window. In that case
-        ' nothing is docked and h keeps its previous value.
+        ' nothing is docked and DockedWindow keeps its previous value.
         If Not app.MainWindowHandle = 0 Then
             SetParent(app.MainWindowHandle, p.Handle)
             ShowWindow(app.MainWindowHandle, SW_MAXIMIZE)
-            h = app.MainWindowHandle
+            DockedWindow = app.MainWindowHandle
         End If
 
     End Sub
@@ -396,8 +396,8 @@ Module Tools
     Public Sub ReleaseApplicationAsChild()
         My.Application.Log.WriteEntry(My.Computer.Clock.LocalTime & " INFO: Releasing Applications, Deleting Parents", TraceEventType.Information)
         ' A null parent returns the window to the desktop as a top-level window.
-        SetParent(h, Nothing)
-        ShowWindow(h, SW_NORMAL)
+        SetParent(DockedWindow, Nothing)
+        ShowWindow(DockedWindow, SW_NORMAL)
     End Sub
 
 #End Region
@@ -409,9 +409,9 @@ Module Tools
         ' Any failure, including a missing key or value, returns Nothing. The path uses
         ' WScript.Shell syntax, for example an HKLM\ prefix, and a trailing backslash reads the
         ' key's default value.
-        On Error GoTo L0
+        On Error GoTo Failed
         Return CreateObject("WScript.Shell").RegRead(path)
-L0: Return Nothing
+Failed: Return Nothing
     End Function
 
     ''' <summary>
@@ -420,10 +420,10 @@ L0: Return Nothing
     ''' </summary>
     Function RegWrite(ByVal path As String, ByVal value As String, Optional ByVal type As String = "REG_SZ") As Boolean
         My.Application.Log.WriteEntry(My.Computer.Clock.LocalTime & " INFO: Writing Registry value: '" & value & "' to '" & path & "'", TraceEventType.Information)
-        On Error GoTo L0
+        On Error GoTo Failed
         CreateObject("WScript.Shell").RegWrite(path, value, type)
         Return True
-L0: Return False
+Failed: Return False
     End Function
 
 #End Region
