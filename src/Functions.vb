@@ -62,15 +62,15 @@ NextStep:
                             ' ReadInnerXml moves the reader past the element's end tag, so the checks
                             ' below it see the next node. An element is read only if it follows
                             ' whitespace or comes in the order ConfigWrite writes.
-                            If objReader.Name = "Path_ArmA" Then Paths.Path_ArmA = objReader.ReadInnerXml.ToString
-                            If objReader.Name = "Path_Backup" Then Paths.Path_Backup = objReader.ReadInnerXml.ToString
-                            If objReader.Name = "Directory_Server" Then Directory_Server = objReader.ReadInnerXml.ToString
-                            If objReader.Name = "Password_Root" Then Password_Root = objReader.ReadInnerXml.ToString
-                            If objReader.Name = "Password_DayZ" Then Password_DayZ = objReader.ReadInnerXml.ToString
-                            If objReader.Name = "Database_Name" Then Database_Name = objReader.ReadInnerXml.ToString
-                            If objReader.Name = "Database_Port" Then Database_Port = objReader.ReadInnerXml.ToString
-                            If objReader.Name = "Database_Instance" Then Database_Instance = objReader.ReadInnerXml.ToString
-                            If objReader.Name = "Config_MaxVehicles" Then Configuration.MaxVehicles = objReader.ReadInnerXml.ToString
+                            If objReader.Name = "Path_ArmA" Then Paths.Path_ArmA = objReader.ReadInnerXml
+                            If objReader.Name = "Path_Backup" Then Paths.Path_Backup = objReader.ReadInnerXml
+                            If objReader.Name = "Directory_Server" Then Directory_Server = objReader.ReadInnerXml
+                            If objReader.Name = "Password_Root" Then Password_Root = objReader.ReadInnerXml
+                            If objReader.Name = "Password_DayZ" Then Password_DayZ = objReader.ReadInnerXml
+                            If objReader.Name = "Database_Name" Then Database_Name = objReader.ReadInnerXml
+                            If objReader.Name = "Database_Port" Then Database_Port = objReader.ReadInnerXml
+                            If objReader.Name = "Database_Instance" Then Database_Instance = objReader.ReadInnerXml
+                            If objReader.Name = "Config_MaxVehicles" Then Configuration.MaxVehicles = objReader.ReadInnerXml
                     End Select
                 End While
             End Using

@@ -487,7 +487,7 @@ Failed: Return False
                             Case "Path_ArmA"
                                 ' ReadInnerXml returns raw markup, so entities such as &amp; are
                                 ' kept as written and not decoded.
-                                Paths.Path_ArmA = aReader.ReadInnerXml.ToString
+                                Paths.Path_ArmA = aReader.ReadInnerXml
                                 My.Application.Log.WriteEntry("Path_ArmA value updated to '" & Paths.Path_ArmA & "'", TraceEventType.Information)
                         End Select
                 End Select
