@@ -61,7 +61,7 @@ Partial Public Class Controlcenter_MainForm
     Friend WithEvents BackupTimer As System.Windows.Forms.Timer
     Friend WithEvents Button_BackupTimer As System.Windows.Forms.Button
 
-    Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Controlcenter_MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' When the XAMPP folder is absent, the stored version is never checked, so a fresh install
         ' always goes through setup first.
         If Directory.Exists(Path_XAMPP) Then
@@ -78,7 +78,7 @@ Partial Public Class Controlcenter_MainForm
     ''''''''''''''''''''''''''''''''''''''''''''''''''''
     ' ON FORM CLOSE ' Aufräumen und alles abstellen
     ''''''''''''''''''''''''''''''''''''''''''''''''''''
-    Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Controlcenter_MainForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Stop the timer before saving so no further Tick is raised while the form is closing.
         If ServiceStateTimer.Enabled Then ServiceStateTimer.Stop()
         ' This runs on every close, whichever of setup, update or start ran at load, so settings

@@ -1,7 +1,7 @@
 Public NotInheritable Class InfoForm
 
     ' Laden
-    Private Sub About_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub InfoForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Version anzeigen
         Me.Label_VersionLocal.Text = String.Format(My.Application.Info.Version.ToString)
         ' Read once when the form loads; the label does not follow later changes.
