@@ -172,30 +172,30 @@ Partial Public Class MainForm
         If main_pnl_adm.Visible = True Then
 
             'check apache
-            Dim apache_process As Boolean = Tools.GetProcessState("httpd")
+            Dim apache_running As Boolean = Tools.GetProcessState("httpd")
 
             ' The service buttons are only refreshed while the Administration panel is visible, so
             ' they can show the previous state for up to one tick after switching to it.
-            If apache_process = False Then
+            If apache_running = False Then
                 btn_adm_apache_start.Enabled = True
                 btn_adm_apache_stop.Enabled = False
                 pbr_adm_apache.Style = ProgressBarStyle.Blocks
 
-            ElseIf apache_process = True Then
+            ElseIf apache_running = True Then
                 btn_adm_apache_start.Enabled = False
                 btn_adm_apache_stop.Enabled = True
                 pbr_adm_apache.Style = ProgressBarStyle.Marquee
             End If
 
             'check mysql
-            Dim mysql_process As Boolean = Tools.GetProcessState("mysqld")
+            Dim mysql_running As Boolean = Tools.GetProcessState("mysqld")
 
-            If mysql_process = False Then
+            If mysql_running = False Then
                 btn_adm_mysql_start.Enabled = True
                 btn_adm_mysql_stop.Enabled = False
                 pbr_adm_mysql.Style = ProgressBarStyle.Blocks
 
-            ElseIf mysql_process = True Then
+            ElseIf mysql_running = True Then
                 btn_adm_mysql_start.Enabled = False
                 btn_adm_mysql_stop.Enabled = True
                 pbr_adm_mysql.Style = ProgressBarStyle.Marquee
